@@ -1,0 +1,154 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.ReportSource
+Imports System.Data.OleDb
+
+Partial Public Class RaceEvaluation
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' All table adapters fill the shared data set before any control is set up, so every table is
+    ''' loaded when the screen shows.
+    ''' </summary>
+    Private Sub RaceEvaluation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.BirdsTableAdapter.Fill(Me.DataSet1.Birds)
+        Me.ParticipantsTableAdapter.Fill(Me.DataSet1.Participants)
+        Me.ClubsTableAdapter.Fill(Me.DataSet1.Clubs)
+        Me.UnionInfoTableAdapter.Fill(Me.DataSet1.UnionInfo)
+        Me.RacePointsTableAdapter.Fill(Me.DataSet1.RacePoints)
+        Me.MembersTableAdapter.Fill(Me.DataSet1.Members)
+        Me.RaceResultsTableAdapter.Fill(Me.DataSet1.RaceResults)
+        Me.ClockDetailTableAdapter.Fill(Me.DataSet1.ClockDetail)
+        Me.RaceProgramTableAdapter.Fill(Me.DataSet1.RaceProgram)
+        ' The form has no border and sits at the top-left corner of the screen.
+        Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+        Me.Location = New Point(0, 0)
+
+
+        ' Both grids start with no data source, and no race is selected.
+        ClockDetailDataGridView.DataSource = Nothing
+
+        RaceNameComboBox.SelectedItem = Nothing
+
+        ' Most panels and the add button start switched off.
+        Panel6.Visible = False
+        Panel5.Enabled = False
+        Panel4.Enabled = False
+        Panel7.Enabled = False
+        AddToRaceButton.Enabled = False
+        RaceNoComboBox.Visible = False
+        Label2.Visible = False
+        ComboBox1.Visible = False
+        Label25.Visible = False
+
+        ' Club and federation pool boxes take the same five labels, Pools1 to Pools5, so each R1
+        ' to R20 pair reads alike.
+        ClubR1CheckBox.Text = Pools1
+        ClubR2CheckBox.Text = Pools2
+        ClubR5CheckBox.Text = Pools3
+        ClubR10CheckBox.Text = Pools4
+        ClubR20CheckBox.Text = Pools5
+
+        FedR1CheckBox.Text = Pools1
+        FedR2CheckBox.Text = Pools2
+        FedR5CheckBox.Text = Pools3
+        FedR10CheckBox.Text = Pools4
+        FedR20CheckBox.Text = Pools5
+
+        InputModeComboBox.SelectedText = "Manual Input"
+        DataGridView1.DataSource = Nothing
+    End Sub
+
+
+    ''' <summary>
+    ''' Button1 closes only this form.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Close()
+    End Sub
+
+    Private Sub ClockHoursTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockHoursTxt.KeyPress
+        ' Code 8 is Backspace, which passes before the digit test so the user can still delete
+        ' characters.
+        If Asc(e.KeyChar) = 8 Then Exit Sub
+        ' Any other non-digit key is swallowed: the character is blanked and the event is marked
+        ' handled, so nothing reaches the box.
+        If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
+            e.KeyChar = Chr(0)
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub ClockHoursTxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ClockHoursTxt.KeyUp
+        ' KeyUp fires on every key release, Backspace included, so any release that leaves exactly
+        ' two characters jumps to the minutes box.
+        If Len(ClockHoursTxt.Text) = 2 Then
+            ClockMinutesTxt.Focus()
+        End If
+    End Sub
+
+    Private Sub ClockHoursTxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockHoursTxt.Leave
+
+
+        ' In Visual Basic an empty string equals Nothing, so a blank hours box skips both checks
+        ' and may be left empty.
+        If Not ClockHoursTxt.Text = Nothing Then
+            ' Hours must be 00 to 23; "24" is cleared and focus is pulled back.
+            If Val(ClockHoursTxt.Text) > 23 Then
+                ClockHoursTxt.Clear()
+                ClockHoursTxt.Focus()
+            End If
+
+            ' A single digit such as "7" keeps focus here, so the value must be typed as "07".
+            ' After the clear above the length is 0, so this focus call also runs.
+            If Len(ClockHoursTxt.Text) <> 2 Then
+                ClockHoursTxt.Focus()
+            End If
+
+        End If
+    End Sub
+
+    Private Sub ClockMinutesTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockMinutesTxt.KeyPress
+        ' Backspace is let through before the digit test, as in the hours box.
+        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
+            e.KeyChar = Chr(0)
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub ClockMinutesTxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ClockMinutesTxt.KeyUp
+        ' As with hours, two characters move focus on, here to the seconds box.
+        If Len(ClockMinutesTxt.Text) = 2 Then
+            ClockSecondsTxt.Focus()
+        End If
+    End Sub
+
+    Private Sub ClockMinutesTxt_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClockMinutesTxt.Leave
+        ' A blank minutes box passes without checks, since empty equals Nothing.
+        If Not ClockMinutesTxt.Text = Nothing Then
+            ' Minutes must be 00 to 59; "60" or more is cleared and refocused.
+            If Val(ClockMinutesTxt.Text) > 59 Then
+                ClockMinutesTxt.Clear()
+                ClockMinutesTxt.Focus()
+            End If
+
+            ' One digit keeps focus, so "5" has to be typed as "05".
+            If Len(ClockMinutesTxt.Text) <> 2 Then
+                ClockMinutesTxt.Focus()
+            End If
+
+        End If
+
+    End Sub
+    Private Sub ClockSecondsTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockSecondsTxt.KeyPress
+        ' Seconds use the same key filter: digits and Backspace only.
+        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
+            e.KeyChar = Chr(0)
+            e.Handled = True
+        End If
+    End Sub
+
+End Class
