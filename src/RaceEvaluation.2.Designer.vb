@@ -8,6 +8,9 @@ Partial Class RaceEvaluation
     Friend WithEvents RaceProgramTableAdapter As VelriRel.DataSet1TableAdapters.RaceProgramTableAdapter
     Friend WithEvents TableAdapterManager As VelriRel.DataSet1TableAdapters.TableAdapterManager
     Friend WithEvents RaceNameComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents YearComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MonthComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents RaceCodeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ClockDetailDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents FKRaceProgramClockDetailBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ClockDetailTableAdapter As VelriRel.DataSet1TableAdapters.ClockDetailTableAdapter

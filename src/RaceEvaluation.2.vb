@@ -21,6 +21,11 @@ Partial Public Class RaceEvaluation
         Me.RaceResultsTableAdapter.Fill(Me.DataSet1.RaceResults)
         Me.ClockDetailTableAdapter.Fill(Me.DataSet1.ClockDetail)
         Me.RaceProgramTableAdapter.Fill(Me.DataSet1.RaceProgram)
+        ' Mono resolves a relation's binding source only when its parent has rows, so both are set
+        ' again once the races are filled, and the results are sorted then.
+        Me.FKRaceProgramClockDetailBindingSource.DataMember = "FK_RaceProgram_ClockDetail"
+        Me.FKRaceProgramRaceResultsBindingSource.DataMember = "FK_RaceProgram_RaceResults"
+        Me.FKRaceProgramRaceResultsBindingSource.Sort = "Velocity DESC"
         ' The form has no border and sits at the top-left corner of the screen.
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Location = New Point(0, 0)

@@ -108,7 +108,7 @@ Partial Public Class RaceEvaluation
 
         Return DIFF
     End Function
-    Private Sub RaceNameComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RaceNameComboBox.TextChanged
+    Private Sub RaceNameComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RaceNameComboBox.TextChanged, RaceNameComboBox.SelectedIndexChanged
         ' Unbinds the grids and locks the entry panels first, so nothing from the previous race
         ' stays editable. They reopen when a clock row is clicked.
         If RaceNameComboBox.Text <> Nothing Then
@@ -158,7 +158,7 @@ Partial Public Class RaceEvaluation
                                    Where clkD.FKRaceProgramClockDetail.RaceYear = YearComboBox.Text _
                               And clkD.FKRaceProgramClockDetail.RaceMonth = MonthComboBox.Text _
                               And clkD.FKRaceProgramClockDetail.RaceName = RaceNameComboBox.Text _
-                              Select clkD.ClockDate).Distinct
+                              Select clkD.BirdClockDate).Distinct
             ' Overnight details are taken from the first distinct clock date of the race.
             Call SetOverNightDetail(DateValue(GetDates.First))
             ClockDetailDataGridView.DataSource = FKRaceProgramClockDetailBindingSource
@@ -246,10 +246,10 @@ Partial Public Class RaceEvaluation
     Private Sub RingNoTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RingNoTextBox.KeyUp
         If RingNoTextBox.Text <> Nothing Then
             If e.KeyCode = Keys.Enter Then
-                ' Cleared first so TempBirds holds only the matches for this farm and ring number.
+                ' Cleared first so TempBirds holds only the matches for this member and ring number.
                 DataSet1.TempBirds.Clear()
                 Dim BirdList = From bird In DataSet1.Birds
-                               Where bird.Farm = FarmsComboBox.Text And bird.RingNo = RingNoTextBox.Text
+                               Where bird.MemberNo = MemberNoTextBox.Text And bird.RingNo = RingNoTextBox.Text
                                Select bird
                                Order By bird.Year, bird.Letters
                 BirdList.CopyToDataTable(DataSet1.TempBirds, LoadOption.PreserveChanges)

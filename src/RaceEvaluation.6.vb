@@ -164,12 +164,12 @@ Partial Public Class RaceEvaluation
         ' ring-in to one day after ring-out.
         dateFrom = fRaceEvaluation.RingInDTTextBox.Text
         dateFrom = DateAdd(DateInterval.Day, -1, dateFrom)
-        Dim StartDateFrom As String = Year(dateFrom) & "-" & Format(Month(dateFrom), "00") & "-" & Format(Day(dateFrom), "00")
+        Dim StartDateFrom As String = Year(dateFrom) & "-" & Format(Month(dateFrom), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateFrom), "00")
 
 
         dateTo = fRaceEvaluation.RingOutDtTextBox.Text
         dateTo = DateAdd(DateInterval.Day, 1, dateTo)
-        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Day(dateTo), "00")
+        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
 
         ' Credentials always come from member number 1. First has no fallback, so that row must
         ' exist.
@@ -198,7 +198,7 @@ Partial Public Class RaceEvaluation
         Dim BenzingLivecode As String = BenzingLiveUleUserTokenCollection.First.BenzingLiveUserName
         Try
 
-            request = DirectCast(HttpWebRequest.Create("https://mypigeons.benzing.live/api/calculators/v2/?api_key=YOUR_API_KEY&token=" & tok & "&format=winspeed" & "&date_from=" & StartDateFrom & "&date_to=" & EndDateFrom & "&loft_id=" & BenzingLivecode & "&country=za"), HttpWebRequest)
+            request = DirectCast(HttpWebRequest.Create(Settings1.Default.BenzingLiveAddress & "?api_key=YOUR_API_KEY&token=" & tok & "&format=winspeed" & "&date_from=" & StartDateFrom & "&date_to=" & EndDateFrom & "&loft_id=" & BenzingLivecode & "&country=za"), HttpWebRequest)
             response = DirectCast(request.GetResponse(), HttpWebResponse)
             reader = New StreamReader(response.GetResponseStream)
 
@@ -265,11 +265,11 @@ Partial Public Class RaceEvaluation
         ' yyyy-MM-dd form.
         dateFrom = fRaceEvaluation.ClocDateTextBox.Text
         dateFrom = DateAdd(DateInterval.Day, -1, dateFrom)
-        Dim StartDateFrom As String = Year(dateFrom) & "-" & Format(Month(dateFrom), "00") & "-" & Format(Day(dateFrom), "00")
+        Dim StartDateFrom As String = Year(dateFrom) & "-" & Format(Month(dateFrom), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateFrom), "00")
 
         dateTo = fRaceEvaluation.ClocDateTextBox.Text
         dateTo = DateAdd(DateInterval.Day, 2, dateTo)
-        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Day(dateTo), "00")
+        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
 
         Dim queryResult = fRaceEvaluation.DataSet1.Members.Where(Function(x) x.MemberNo = 1)
         Dim BenzingLiveUleUserTokenCollection = (From item In queryResult Select item.BenzingLivePW, item.BenzingLiveUserName)

@@ -32,6 +32,9 @@ Partial Class RaceEvaluation
         Me.RaceProgramTableAdapter = New VelriRel.DataSet1TableAdapters.RaceProgramTableAdapter()
         Me.TableAdapterManager = New VelriRel.DataSet1TableAdapters.TableAdapterManager()
         Me.RaceNameComboBox = New System.Windows.Forms.ComboBox()
+        Me.YearComboBox = New System.Windows.Forms.ComboBox()
+        Me.MonthComboBox = New System.Windows.Forms.ComboBox()
+        Me.RaceCodeTextBox = New System.Windows.Forms.TextBox()
         Me.ClockDetailDataGridView = New System.Windows.Forms.DataGridView()
         Me.ClockStartDTDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ClockStopDTDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -263,6 +266,25 @@ Partial Class RaceEvaluation
         Me.RaceNameComboBox.Name = "RaceNameComboBox"
         Me.RaceNameComboBox.Size = New System.Drawing.Size(320, 26)
         Me.RaceNameComboBox.TabIndex = 66
+        '
+        'YearComboBox, MonthComboBox and RaceCodeTextBox show the selected race's year, month and code
+        '
+        Me.YearComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RaceProgramBindingSource, "RaceYear", True))
+        Me.YearComboBox.Location = New System.Drawing.Point(500, 17)
+        Me.YearComboBox.Name = "YearComboBox"
+        Me.YearComboBox.Size = New System.Drawing.Size(60, 21)
+        Me.YearComboBox.TabStop = False
+        Me.MonthComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RaceProgramBindingSource, "RaceMonth", True))
+        Me.MonthComboBox.Location = New System.Drawing.Point(566, 17)
+        Me.MonthComboBox.Name = "MonthComboBox"
+        Me.MonthComboBox.Size = New System.Drawing.Size(90, 21)
+        Me.MonthComboBox.TabStop = False
+        Me.RaceCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RaceProgramBindingSource, "RaceCode", True))
+        Me.RaceCodeTextBox.Location = New System.Drawing.Point(662, 17)
+        Me.RaceCodeTextBox.Name = "RaceCodeTextBox"
+        Me.RaceCodeTextBox.ReadOnly = True
+        Me.RaceCodeTextBox.Size = New System.Drawing.Size(60, 20)
+        Me.RaceCodeTextBox.TabStop = False
         '
         'ClockDetailDataGridView
         '
@@ -1743,7 +1765,6 @@ Partial Class RaceEvaluation
         '
         Me.FKRaceProgramRaceResultsBindingSource.DataMember = "FK_RaceProgram_RaceResults"
         Me.FKRaceProgramRaceResultsBindingSource.DataSource = Me.RaceProgramBindingSource
-        Me.FKRaceProgramRaceResultsBindingSource.Sort = "Velocity DESC"
         '
         'RaceResultsTableAdapter
         '
@@ -1823,6 +1844,9 @@ Partial Class RaceEvaluation
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.RaceNameComboBox)
+        Me.Controls.Add(Me.YearComboBox)
+        Me.Controls.Add(Me.MonthComboBox)
+        Me.Controls.Add(Me.RaceCodeTextBox)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button1)
         Me.Name = "RaceEvaluation"

@@ -1,0 +1,128 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' The test runner. Each Test_ method runs on its own new database made from src/schema.sql and
+''' seeded by Seed, with the program started as its start command starts it (Form1, the main
+''' form). Message boxes and file dialogs are answered from Answers and Files, and what the
+''' message boxes said is kept in Said.
+''' </summary>
+Module Harness
+    Public Said As New List(Of String)
+    Public Answers As New Queue(Of DialogResult)
+    Public Files As New Queue(Of String)
+    Private WithEvents Answerer As New Timer With {.Interval = 50}
+    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Function Main() As Integer
+        Dim passed As Integer = 0, failed As Integer = 0
+        Answerer.Start()
+        For Each test In From t In GetType(Harness).Assembly.GetTypes() From m In t.GetMethods() Where m.Name.StartsWith("Test_") Order By t.Name, m.MetadataToken Select m
+            Try
+                Fresh()
+                test.Invoke(Nothing, Nothing)
+                passed += 1
+                Console.WriteLine("ok   " & test.DeclaringType.Name & "." & test.Name)
+            Catch ex As Exception
+                Dim inner = If(ex.InnerException, ex)
+                failed += 1
+                Console.WriteLine("FAIL " & test.DeclaringType.Name & "." & test.Name & ": " & inner.Message & vbLf & inner.StackTrace)
+            End Try
+            VelriRel.My.MyProject.Forms.Form1 = Nothing
+            Pump()
+        Next
+        Console.WriteLine(passed & " passed, " & failed & " failed")
+        Return If(failed = 0, 0, 1)
+    End Function
+
+    ''' <summary>The database file, under the folder that Form1 sets as DataDirectory.</summary>
+    Function Database() As String
+        Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "ResultCombiner", "ResultCombinerDB.sdf")
+    End Function
+
+    Sub Fresh()
+        Said.Clear()
+        Answers.Clear()
+        Files.Clear()
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Database))
+        IO.File.Delete(Database)
+        Using c As New SqliteConnection("Data Source=" & Database)
+            c.Open()
+            Call New SqliteCommand(IO.File.ReadAllText(Data("schema.sql")), c).ExecuteNonQuery()
+        End Using
+        ' Form1's shared constructor, on the first test, sets DataDirectory and backs the file up.
+        Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(GetType(VelriRel.Form1).TypeHandle)
+        Seed.Load()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+    End Sub
+
+    ''' <summary>Starts the program: its main form, which opens the Menu.</summary>
+    Function Start() As VelriRel.Form1
+        Dim main = VelriRel.My.MyProject.Forms.Form1
+        main.Show()
+        Pump()
+        Return main
+    End Function
+
+    Function Data(ByVal name As String) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", name)
+    End Function
+
+    Sub Pump(Optional ByVal ms As Integer = 100)
+        Dim until = Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop While Now < until
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's key, click or focus would.</summary>
+    Sub Raise(ByVal control As Object, ByVal handler As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(handler, Hidden, Nothing, New Type() {args.GetType()}, Nothing).Invoke(control, New Object() {args})
+        Pump(20)
+    End Sub
+
+    Sub Press(ByVal box As Control, ByVal key As Keys)
+        Raise(box, "OnKeyUp", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>Types text into a box one key at a time, through its key filters.</summary>
+    Sub Type(ByVal box As TextBox, ByVal text As String)
+        For Each ch In text
+            Dim e As New KeyPressEventArgs(ch)
+            Raise(box, "OnKeyPress", e)
+            If Not e.Handled And e.KeyChar <> ChrW(0) Then box.AppendText(e.KeyChar)
+            Raise(box, "OnKeyUp", New KeyEventArgs(CType(Asc(Char.ToUpper(ch)), Keys)))
+        Next
+    End Sub
+
+    Function Child(Of T As Form)(ByVal main As Form) As T
+        Return main.MdiChildren.OfType(Of T).LastOrDefault
+    End Function
+
+    Sub Expect(ByVal condition As Boolean, ByVal what As String)
+        If Not condition Then Throw New Exception("expected " & what & "; message boxes said: " & String.Join(" | ", Said))
+    End Sub
+
+    Sub ExpectSaid(ByVal text As String)
+        Expect(Said.Any(Function(s) s.Contains(text)), "a message with """ & text & """")
+    End Sub
+
+    Private Sub Answer() Handles Answerer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).ToList
+            If f.GetType.Name = "MessageBoxForm" Then
+                Said.Add(f.GetType.GetField("msgbox_text", Hidden).GetValue(f))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue, DialogResult.Yes)
+            ElseIf f.GetType.Name = "DialogForm" Then
+                Dim dialog = f.GetType.GetField("owner", Hidden).GetValue(f)
+                Dim fields = GetType(FileDialog)
+                If Files.Count = 0 Then
+                    CType(fields.GetField("cancelButton", Hidden).GetValue(dialog), Button).PerformClick()
+                Else
+                    CType(fields.GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = Files.Dequeue
+                    CType(fields.GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
+                End If
+            End If
+        Next
+    End Sub
+End Module
