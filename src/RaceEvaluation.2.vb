@@ -22,9 +22,11 @@ Partial Public Class RaceEvaluation
         Me.ClockDetailTableAdapter.Fill(Me.DataSet1.ClockDetail)
         Me.RaceProgramTableAdapter.Fill(Me.DataSet1.RaceProgram)
         ' Mono resolves a relation's binding source only when its parent has rows, so both are set
-        ' again once the races are filled, and the results are sorted then.
+        ' again once the races are filled, the clock detail boxes bound anew, and the results
+        ' sorted then.
         Me.FKRaceProgramClockDetailBindingSource.DataMember = "FK_RaceProgram_ClockDetail"
         Me.FKRaceProgramRaceResultsBindingSource.DataMember = "FK_RaceProgram_RaceResults"
+        Panel6.BindingContext = New BindingContext
         Me.FKRaceProgramRaceResultsBindingSource.Sort = "Velocity DESC"
         ' The form has no border and sits at the top-left corner of the screen.
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
@@ -156,4 +158,65 @@ Partial Public Class RaceEvaluation
         End If
     End Sub
 
+End Class
+
+Partial Public Class RaceEvaluation
+
+    ''' <summary>
+    ''' The second seconds digit completes the bird's clock time on the clock date. Its share of the
+    ''' variation, the dark hours and the day rules are applied as AddEclockToRaceButton_Click in
+    ''' BenzingLiveData applies them, and the velocity is shown for Add To Race.
+    ''' </summary>
+    Private Sub ClockSecondsTxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ClockSecondsTxt.KeyUp
+        If Len(ClockSecondsTxt.Text) <> 2 Or Len(ClockHoursTxt.Text) <> 2 Or Len(ClockMinutesTxt.Text) <> 2 Then Exit Sub
+        Dim PigeonClockTime As Date = DateValue(ClocDateTextBox.Text) & " " & ClockHoursTxt.Text & ":" & ClockMinutesTxt.Text & ":" & ClockSecondsTxt.Text
+        Dim ReleaseDT As Date = LiberatedDTTextBox.Text
+        Dim StartDT As Date = RingInDTTextBox.Text
+        Dim StopDT As Date = RingOutDtTextBox.Text
+        Dim Vliegspeed As Integer = DataSet1.UnionInfo.First.SecPerHour
+        Dim W_VariasieDuif As Decimal = DateDiff("s", StartDT, PigeonClockTime)
+        Dim WaterVliegen As Decimal = DateDiff("s", StartDT, StopDT)
+        DonkerUre = TimeValue(DarkHoursTextBox.Text)
+
+        Dim W_Variasie As Decimal = Int(W_VariasieDuif * Val(VariationTextBox.Text) / WaterVliegen)
+        Dim tussenberekeninginten As Decimal = WaterVliegen / 3600 * Vliegspeed
+        If Val(VariationTextBox.Text) > tussenberekeninginten Then W_Variasie = 0
+        If Val(VariationTextBox.Text) < (-tussenberekeninginten) Then W_Variasie = Val(VariationTextBox.Text) * 2
+        Dim newclockDateTime As Date = DateAdd("s", -W_Variasie, PigeonClockTime)
+
+        If (RaceDay = 0 And newclockDateTime > Day1CloseTime) Or (RaceDay = 1 And newclockDateTime < Day2OpenTime) Then
+            PigeonClockTime = Day2OpenTime
+            W_Variasie = 0
+            DonkerUre = TimeValue(Day2DarkHours)
+        ElseIf (RaceDay = 1 And newclockDateTime > Day2CloseTime) Or (RaceDay = 2 And newclockDateTime < Day3OpenTime) Then
+            PigeonClockTime = Day3OpenTime
+            W_Variasie = 0
+            DonkerUre = TimeValue(Day3DarkHours)
+        End If
+
+        KlokDagTyd = PigeonClockTime
+        Dim Seconds As Decimal = DateDiff("s", ReleaseDT, PigeonClockTime) - W_Variasie - DateDiff("s", TimeValue("00:00:00"), DonkerUre)
+        VelocityTextBox.Text = Math.Round(Val(DistanceTextBox.Text) * 60 / Seconds, 5)
+        AddToRaceButton.Enabled = True
+        AddToRaceButton.Focus()
+    End Sub
+
+    Private Sub ClockSecondsTxt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockSecondsTxt.TextChanged
+        ' A changed time needs its velocity worked out again.
+        VelocityTextBox.Clear()
+        AddToRaceButton.Enabled = False
+    End Sub
+
+    Private Sub MemberNoTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MemberNoTextBox.Enter
+        MemberNoTextBox.SelectAll()
+    End Sub
+
+    Private Sub MemberNoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MemberNoTextBox.KeyPress
+        ' Digits, Backspace, and the "s" that opens the member search.
+        If Asc(e.KeyChar) = 8 Or LCase(e.KeyChar) = "s" Then Exit Sub
+        If IsNumeric(e.KeyChar) = False Then
+            e.KeyChar = Chr(0)
+            e.Handled = True
+        End If
+    End Sub
 End Class

@@ -50,6 +50,11 @@ Partial Public Class RaceEvaluation
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding constructor drops formattingEnabled, so the date formats are switched on
+        ' here; without them the times would lose their seconds.
+        For Each box In New TextBox() {LiberatedDTTextBox, RingInDTTextBox, RingOutDtTextBox, ClocDateTextBox, DarkHoursTextBox, TextBox1, TextBox2, TextBox3, TextBox4}
+            box.DataBindings(0).FormattingEnabled = True
+        Next
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -78,7 +78,11 @@ Module Harness
 
     ''' <summary>Raises a control's event as the user's key, click or focus would.</summary>
     Sub Raise(ByVal control As Object, ByVal handler As String, ByVal args As EventArgs)
-        control.GetType().GetMethod(handler, Hidden, Nothing, New Type() {args.GetType()}, Nothing).Invoke(control, New Object() {args})
+        Try
+            control.GetType().GetMethod(handler, Hidden, Nothing, New Type() {args.GetType()}, Nothing).Invoke(control, New Object() {args})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
         Pump(20)
     End Sub
 

@@ -15,6 +15,8 @@ Module Seed
         ds.RaceProgram.Rows.Add("No Point Race", "2026", "06", "NP1", 0D, "Nowhere")
         ds.RaceProgram.Rows.Add("No Clock Race", "2026", "07", "NC1", -32.35D, "Beaufort West")
         ds.ClockDetail.Rows.Add("BW Young Birds", #5/2/2026 5:00:00 AM#, #5/3/2026 8:00:00 PM#, #5/2/2026#, #5/2/2026 7:00:00 AM#, #12:00:00 AM#)
+        ds.ClockDetail.Rows.Add("BW Young Birds", #5/2/2026 5:00:00 AM#, #5/3/2026 8:00:00 PM#, #5/3/2026#, #5/2/2026 7:00:00 AM#, #12:00:00 AM#)
+        ds.ClockDetail.Rows.Add("BW Young Birds", #5/2/2026 5:00:00 AM#, #5/4/2026 8:00:00 PM#, #5/4/2026#, #5/2/2026 7:00:00 AM#, #12:00:00 AM#)
         ds.Participants.Rows.Add("BW Young Birds", "PTA", 10, 120)
         AddMember(ds, 1, "Botha", "Alpha Loft", -25.75D, 28.19D, "PTA", "loft1", "tok123")
         AddMember(ds, 2, "Nel", "Beta Loft", Nothing, Nothing, "PTA", "", "")

@@ -38,9 +38,11 @@ Module StartTests
         ExpectSaid("No Clock Detail set for this Race !")
     End Sub
 
-    Sub OpenEntry(ByVal re As VelriRel.RaceEvaluation)
+    ''' <summary>Chooses the race and clicks its clock detail of the given day (0 to 2).</summary>
+    Sub OpenEntry(ByVal re As VelriRel.RaceEvaluation, Optional ByVal day As Integer = 0)
         ChooseRace(re, "BW Young Birds")
-        Raise(re.ClockDetailDataGridView, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        re.FKRaceProgramClockDetailBindingSource.Position = day
+        Raise(re.ClockDetailDataGridView, "OnCellClick", New DataGridViewCellEventArgs(0, day))
     End Sub
 
     Public Sub Test_MemberNumberShowsLoftAndDistance()
