@@ -32,7 +32,7 @@ Public Class CoordinateConverter
         If D < 0 Or D > Limit Or M < 0 Or M >= 60 Or S < 0 Or S >= 60 Then Return Nothing
         Dim Result As Decimal = Math.Round(D + M / 60 + S / 3600, 6)
         If Negative Then Result = -Result
-        Return Result
+        Return CDbl(Result)
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
