@@ -18,7 +18,7 @@ Partial Public Class RaceEvaluation
     ''' decimal degrees. The result is rounded to whole units of EJS. There is no declared return
     ''' type, so the Decimal is returned as Object.
     ''' </summary>
-    Public Function CalcDistance(ByVal LIDB As Decimal, ByVal LIDL As Decimal, ByVal PUTB As Decimal, ByVal PUTL As Decimal)
+    Public Shared Function CalcDistance(ByVal LIDB As Decimal, ByVal LIDL As Decimal, ByVal PUTB As Decimal, ByVal PUTL As Decimal)
         Dim PI As Decimal = CType((3.14159265359), Decimal)
         ' EJS is the ellipsoid's equatorial radius in metres and E its flattening. EJSQM1 is the
         ' polar radius derived from them.

@@ -4,7 +4,7 @@
 Public Class Reports
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents CrystalReportViewer1 As New CrystalDecisions.Windows.Forms.CrystalReportViewer With {.Dock = DockStyle.Fill, .ReadOnly = True, .Name = "CrystalReportViewer1"}
+    Friend WithEvents CrystalReportViewer1 As New CrystalDecisions.Windows.Forms.CrystalReportViewer With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .Name = "CrystalReportViewer1"}
 
     Public Sub New()
         Me.Name = "Reports"

@@ -11,6 +11,8 @@ Module Harness
     Public Said As New List(Of String)
     Public Answers As New Queue(Of DialogResult)
     Public Files As New Queue(Of String)
+    ''' <summary>What the user does in the program's own modal dialogs, one action a dialog.</summary>
+    Public Actions As New Queue(Of Action(Of Form))
     Private WithEvents Answerer As New Timer With {.Interval = 50}
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
@@ -28,7 +30,12 @@ Module Harness
                 failed += 1
                 Console.WriteLine("FAIL " & test.DeclaringType.Name & "." & test.Name & ": " & inner.Message & vbLf & inner.StackTrace)
             End Try
-            VelriRel.My.MyProject.Forms.Form1 = Nothing
+            With VelriRel.My.MyProject.Forms
+                .Password = Nothing
+                .SearchMembers = Nothing
+                .Reports = Nothing
+                .Form1 = Nothing
+            End With
             Pump()
         Next
         Console.WriteLine(passed & " passed, " & failed & " failed")
@@ -44,6 +51,7 @@ Module Harness
         Said.Clear()
         Answers.Clear()
         Files.Clear()
+        Actions.Clear()
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Database))
         IO.File.Delete(Database)
         Using c As New SqliteConnection("Data Source=" & Database)
@@ -90,6 +98,12 @@ Module Harness
         Raise(box, "OnKeyUp", New KeyEventArgs(key))
     End Sub
 
+    ''' <summary>Fills a bound box and leaves it, as the user does.</summary>
+    Sub Edit(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        Raise(box, "OnValidating", New ComponentModel.CancelEventArgs())
+    End Sub
+
     ''' <summary>Types text into a box one key at a time, through its key filters.</summary>
     Sub Type(ByVal box As TextBox, ByVal text As String)
         For Each ch In text
@@ -117,6 +131,8 @@ Module Harness
             If f.GetType.Name = "MessageBoxForm" Then
                 Said.Add(f.GetType.GetField("msgbox_text", Hidden).GetValue(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue, DialogResult.Yes)
+            ElseIf f.Modal And f.GetType.Assembly Is GetType(VelriRel.Form1).Assembly And Actions.Count > 0 Then
+                f.BeginInvoke(Actions.Dequeue(), f)
             ElseIf f.GetType.Name = "DialogForm" Then
                 Dim dialog = f.GetType.GetField("owner", Hidden).GetValue(f)
                 Dim fields = GetType(FileDialog)

@@ -1,0 +1,87 @@
+''' <summary>Issue 6: the password dialog and the Members register behind it.</summary>
+Module AdminTests
+    Sub TypePassword(ByVal password As String)
+        Actions.Enqueue(Sub(f)
+                            CType(f, VelriRel.Password).PasswordTextBox.Text = password
+                            CType(f, VelriRel.Password).OK.PerformClick()
+                        End Sub)
+    End Sub
+
+    Function Register() As VelriRel.Members
+        Dim main = Start()
+        TypePassword("secret")
+        main.AdminUnionRaceSecretaryOnlyToolStripMenuItem.PerformClick()
+        Pump()
+        Return Child(Of VelriRel.Members)(main)
+    End Function
+
+    Function Saved() As VelriRel.DataSet1.MembersDataTable
+        Dim table As New VelriRel.DataSet1.MembersDataTable
+        Call New VelriRel.DataSet1TableAdapters.MembersTableAdapter().Fill(table)
+        Return table
+    End Function
+
+    Public Sub Test_PasswordOpensRegisterAndRefusesOthers()
+        Dim main = Start()
+        TypePassword("wrong")
+        TypePassword("")
+        TypePassword("secret")
+        main.AdminUnionRaceSecretaryOnlyToolStripMenuItem.PerformClick()
+        Pump()
+        Expect(Said.Where(Function(s) s = "Incorrect Password !").Count = 2, "the wrong and the empty password refused")
+        Expect(VelriRel.SelectedUI = "Admin" And Child(Of VelriRel.Members)(main) IsNot Nothing, "the register open in the main window")
+    End Sub
+
+    Public Sub Test_RegisterListsFindsAndShowsMembers()
+        Dim mem = Register()
+        Expect(mem.TempMembersDataGridView.Rows.Count = 4 And mem.TextBox2.Text = "4", "all four members listed")
+        Expect(mem.SurnameTextBox.Text = "Botha" And mem.LoftNameTextBox.Text = "Alpha Loft", "the selected member's details, got " & mem.SurnameTextBox.Text)
+        mem.TextBox1.Text = "venter"
+        mem.Button2.PerformClick()
+        Expect(mem.TempMembersDataGridView.Rows.Count = 1 And mem.MemberNoTextBox.Text = "4", "the member found")
+        mem.ClubSearchComboBox.SelectedIndex = mem.ClubSearchComboBox.FindStringExact("PTA")
+        Raise(mem.ClubSearchComboBox, "OnDropDownClosed", EventArgs.Empty)
+        Expect(mem.TempMembersDataGridView.Rows.Count = 2, "the club's two members")
+        mem.ShowAllMembersButton.PerformClick()
+        Expect(mem.TempMembersDataGridView.Rows.Count = 4, "Show All")
+    End Sub
+
+    Public Sub Test_NewAcceptCancelAndDelete()
+        Dim mem = Register()
+        mem.AddMemberButton.PerformClick()
+        Expect(mem.MemberNoTextBox.Text = "5", "the next member number, got " & mem.MemberNoTextBox.Text)
+        Edit(mem.SurnameTextBox, "Kruger")
+        Edit(mem.LoftNameTextBox, "Epsilon Loft")
+        mem.ComboBox1.SelectedIndex = mem.ComboBox1.FindStringExact("JHB")
+        Expect(mem.ClubFullNameTextBox.Text = "Johannesburg Club" And mem.OrgFullNameTextBox.Text = "Test Union" And mem.OrgAbrevTextBox.Text = "TU", "the club fields filled")
+        mem.AcceptChangesButton.PerformClick()
+        Dim added = Saved().FirstOrDefault(Function(m) m.MemberNo = 5)
+        Expect(added IsNot Nothing AndAlso added.Surname = "Kruger" And added.ClubAbrev = "JHB" And added.ClubFullName = "Johannesburg Club", "the new member saved")
+        Edit(mem.SurnameTextBox, "Changed")
+        mem.CancelUpdateMemberButton.PerformClick()
+        Expect(Saved().First(Function(m) m.MemberNo = 5).Surname = "Kruger" And Not mem.DataSet1.Members.Any(Function(m) m.Surname = "Changed"), "Cancel undoes the change")
+        mem.TextBox1.Text = "kruger"
+        mem.Button2.PerformClick()
+        Answers.Enqueue(DialogResult.No)
+        mem.DeleteMemberButton.PerformClick()
+        Expect(Saved().Count = 5, "No keeps the member")
+        mem.DeleteMemberButton.PerformClick()
+        Expect(Saved().Count = 4 And Not Saved().Any(Function(m) m.MemberNo = 5), "Delete removes the member")
+    End Sub
+
+    Public Sub Test_PrintsShowInTheReportWindowAndMenuCloses()
+        Dim mem = Register()
+        mem.Button3.PerformClick()
+        ExpectSaid("You must select a Club !")
+        mem.ClubSearchComboBox.SelectedIndex = mem.ClubSearchComboBox.FindStringExact("PTA")
+        mem.Button3.PerformClick()
+        Dim viewer = VelriRel.My.MyProject.Forms.Reports.CrystalReportViewer1
+        Expect(viewer.Rows.Count = 2 And VelriRel.My.MyProject.Forms.Reports.Visible, "the club's two members in the report window")
+        mem.ShowAllMembersButton.PerformClick()
+        mem.PrintDistancesButton.PerformClick()
+        Expect(viewer.Rows.Count = 1 AndAlso CDec(viewer.Rows(0).Cells("Distance").Value) = VelriRel.RaceEvaluation.CalcDistance(-25.75D, 28.19D, -32.35D, 22.58D), "the distance to Beaufort West")
+        mem.Button1.PerformClick()
+        Pump()
+        Expect(Child(Of VelriRel.Members)(VelriRel.My.MyProject.Forms.Form1) Is Nothing, "Menu closes the register")
+    End Sub
+End Module
