@@ -26,6 +26,7 @@ Partial Class Form1
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ImportResultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ImportResultsFromHawkFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExportResultsToFlashdriveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AdminUnionRaceSecretaryOnlyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -36,7 +37,7 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportResultsToolStripMenuItem, Me.ImportResultsFromHawkFileToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImportResultsToolStripMenuItem, Me.ImportResultsFromHawkFileToolStripMenuItem, Me.ExportResultsToFlashdriveToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -52,6 +53,12 @@ Partial Class Form1
         Me.ImportResultsFromHawkFileToolStripMenuItem.Name = "ImportResultsFromHawkFileToolStripMenuItem"
         Me.ImportResultsFromHawkFileToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
         Me.ImportResultsFromHawkFileToolStripMenuItem.Text = "import results From Hawk File"
+        '
+        'ExportResultsToFlashdriveToolStripMenuItem
+        '
+        Me.ExportResultsToFlashdriveToolStripMenuItem.Name = "ExportResultsToFlashdriveToolStripMenuItem"
+        Me.ExportResultsToFlashdriveToolStripMenuItem.Size = New System.Drawing.Size(232, 22)
+        Me.ExportResultsToFlashdriveToolStripMenuItem.Text = "Export Results To Flashdrive"
         '
         'MenuStrip1
         '
@@ -115,4 +122,5 @@ Partial Class Form1
     Friend WithEvents AdminUnionRaceSecretaryOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportResultsFromHawkFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RaceAdminToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportResultsToFlashdriveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -79,7 +79,7 @@ Public Class Form1
         CoordinateConvertForm.Show()
     End Sub
 
-    Private Sub ExportResultsToFlashdriveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportResultsToFlashdriveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportResultsToFlashdriveToolStripMenuItem.Click
 
         For Each ChildForm As Form In Me.MdiChildren
             If ChildForm.FindForm.Name <> "Menu" Then ChildForm.Close()

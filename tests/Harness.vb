@@ -126,22 +126,24 @@ Module Harness
         Expect(Said.Any(Function(s) s.Contains(text)), "a message with """ & text & """")
     End Sub
 
+    Private Answered As New HashSet(Of Form)
+
     Private Sub Answer() Handles Answerer.Tick
-        For Each f In Application.OpenForms.Cast(Of Form).ToList
+        Answered.RemoveWhere(Function(h) Not h.Visible)
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(o) Not Answered.Contains(o)).ToList
             If f.GetType.Name = "MessageBoxForm" Then
                 Said.Add(f.GetType.GetField("msgbox_text", Hidden).GetValue(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue, DialogResult.Yes)
             ElseIf f.Modal And f.GetType.Assembly Is GetType(VelriRel.Form1).Assembly And Actions.Count > 0 Then
                 f.BeginInvoke(Actions.Dequeue(), f)
             ElseIf f.GetType.Name = "DialogForm" Then
+                ' The click runs from the message loop, so a message box that the dialog's FileOk
+                ' shows is answered too.
+                Answered.Add(f)
                 Dim dialog = f.GetType.GetField("owner", Hidden).GetValue(f)
-                Dim fields = GetType(FileDialog)
-                If Files.Count = 0 Then
-                    CType(fields.GetField("cancelButton", Hidden).GetValue(dialog), Button).PerformClick()
-                Else
-                    CType(fields.GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = Files.Dequeue
-                    CType(fields.GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
-                End If
+                Dim field = Function(name As String) GetType(FileDialog).GetField(name, Hidden).GetValue(dialog)
+                If Files.Count > 0 Then CType(field("fileNameComboBox"), ComboBox).Text = Files.Dequeue
+                f.BeginInvoke(New Action(AddressOf CType(field(If(CType(field("fileNameComboBox"), ComboBox).Text = "", "cancelButton", "openSaveButton")), Button).PerformClick))
             End If
         Next
     End Sub
