@@ -34,11 +34,11 @@ Partial Public Class DataSet1
         End Sub
 
         ''' <summary>
-        ''' An empty column reads as Nothing, the default of the property's type, so the code's
-        ''' comparisons with Nothing hold for it.
+        ''' An empty column reads as Nothing, the default of the property's type, and as "" for
+        ''' text, so the code's comparisons with Nothing and its string members hold for it.
         ''' </summary>
         Protected Function Value(ByVal column As String) As Object
-            If IsNull(column) Then Return Nothing
+            If IsNull(column) Then Return If(Table.Columns(column).DataType Is GetType(String), "", Nothing)
             Return Me(column)
         End Function
     End Class

@@ -220,3 +220,23 @@ Partial Public Class RaceEvaluation
         End If
     End Sub
 End Class
+
+Partial Public Class RaceEvaluation
+
+    ''' <summary>
+    ''' Unikon Clock: the chosen fancier's rows of the file become the lines that BenzingLiveData's
+    ''' Unikon branch reads (the fancier; master and pigeon clock times as ddMMyyyyHH:mm:ss; the
+    ''' race number; then a bird a line), and the clock window opens.
+    ''' </summary>
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        If ComboBox1.SelectedIndex < 0 Then Exit Sub
+        Dim Clockings = (From row In UnikonDS.Tables(1) Where row(0).ToString = ComboBox1.Text Select row).ToList
+        LiveData = ComboBox1.Text & vbNewLine & Format(CDate(Clockings(0)("Master")), "ddMMyyyyHH:mm:ss") & Format(CDate(Clockings(0)("Pigeon")), "ddMMyyyyHH:mm:ss") & vbNewLine & Clockings(0)("RaceNo") & vbNewLine
+        For Each row In Clockings
+            LiveData = LiveData & row("Year") & " " & row("Letters") & " " & row("RingNo") & " " & row("Sex") & " " & Format(CDate(row("Arrival")), "dd/MM/yyyy HH:mm:ss") & " " & row("Colour") & vbNewLine
+        Next
+        Dim Unikon As New BenzingLiveData
+        Unikon.MdiParent = Form1
+        Unikon.Show()
+    End Sub
+End Class

@@ -17,14 +17,11 @@ Partial Friend NotInheritable Class Settings1
         End Set
     End Property
 
-    <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://mypigeons.benzing.live/api/calculators/v2/")>
-    Public Property BenzingLiveAddress As String
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://mypigeons.benzing.live/api/calculators/v2/")>
+    Public ReadOnly Property BenzingLiveAddress As String
         Get
             Return Me("BenzingLiveAddress")
         End Get
-        Set(ByVal value As String)
-            Me("BenzingLiveAddress") = value
-        End Set
     End Property
 
     <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("R1")>

@@ -22,6 +22,7 @@ Module Seed
         AddMember(ds, 2, "Nel", "Beta Loft", Nothing, Nothing, "PTA", "", "")
         AddMember(ds, 3, "Smit", "Gamma Loft", -25.8D, 28.2D, "", "", "")
         AddMember(ds, 4, "Venter", "Delta Loft", -26.2D, 28.0D, "JHB", "", "TPM1234")
+        AddMember(ds, 5, "Kotze", "Zeta Loft", -25.7D, 28.2D, "PTA", "", "TPM1234")
         ds.Birds.Rows.Add(1, "1234", 1234, "ZA", "26", "BB", "C")
         ds.Birds.Rows.Add(1, "5555", 5555, "ZA", "25", "RC", "H")
         ds.Birds.Rows.Add(1, "5555", 5555, "ZB", "26", "BB", "C")
