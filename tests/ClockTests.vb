@@ -8,9 +8,9 @@ Module ClockTests
     Const TaurisFolder As String = "c:/Program Files/TauRIS Club/race/"
 
     ''' <summary>Race Evaluation at the race's first clock detail, in the mode, member and Enter.</summary>
-    Function Clock(ByVal mode As String, Optional ByVal member As String = "1") As VelriRel.RaceEvaluation
+    Function Clock(ByVal mode As String, Optional ByVal member As String = "1", Optional ByVal day As Integer = 0) As VelriRel.RaceEvaluation
         Dim re = StartTests.OpenRaceEvaluation()
-        StartTests.OpenEntry(re)
+        StartTests.OpenEntry(re, day)
         re.InputModeComboBox.SelectedIndex = re.InputModeComboBox.FindStringExact(mode)
         Expect(re.RaceNoComboBox.Visible = (mode <> "Bricon Clock" And mode <> "Unikon Clock"), "the race number offered for " & mode)
         re.MemberNoTextBox.Text = member
@@ -126,6 +126,41 @@ Module ClockTests
         Press(re.VariationTextBox, Keys.Enter)
         Pump(300)
         ExpectListed()
+    End Sub
+
+    ''' <summary>
+    ''' Add To Race from the clock window for one bird clocked at the time, on the clock detail of
+    ''' the day (0 to 2) with the variation; returns the velocity saved.
+    ''' </summary>
+    Function Added(ByVal day As Integer, ByVal variation As String, ByVal clocked As Date) As Decimal
+        Environment.SetEnvironmentVariable("ECLOCK_DATA", Data("benzing-clock.d00"))
+        Clock("Benzing Clock", "1", day)
+        Dim w = Window()
+        w.DataSet1.ElectronicClocks.Clear()
+        w.DataSet1.ElectronicClocks.Rows.Add("8888", "ZZ", "26", "BB", "C", clocked, "1")
+        w.VariationTextBox.Text = variation
+        w.AddEclockToRaceButton.PerformClick()
+        Pump()
+        Dim saved = ResultsTests.Results()
+        Added = saved.Single(Function(r) r.RingNo = "8888").Velocity
+        saved.Single(Function(r) r.RingNo = "8888").Delete()
+        Call New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter().Update(saved)
+    End Function
+
+    Public Sub Test_AddToRaceVariationAndDayRules()
+        Dim distance = VelriRel.RaceEvaluation.CalcDistance(-25.75D, 28.19D, -32.35D, 22.58D)
+        Dim speed = Function(seconds As Long) Math.Round(distance * 60 / seconds, 5)
+        Dim release = #5/2/2026 7:00:00 AM#
+        ' 5 h into a 39 h run with 12 s: Int(1.54) = 1 s; the limit is 117 s, past it none or twice.
+        Expect(Added(0, "12", #5/2/2026 10:00:00 AM#) = speed(10799), "the variation's share")
+        Expect(Added(0, "118", #5/2/2026 10:00:00 AM#) = speed(10800), "no correction above the limit")
+        Expect(Added(0, "-118", #5/2/2026 10:00:00 AM#) = speed(10800 + 236), "twice the variation below minus the limit")
+        Dim day1 = DateDiff("s", release, VelriRel.Day1CloseTime)
+        Dim day2 = DateDiff("s", VelriRel.Day2OpenTime, VelriRel.Day2CloseTime)
+        Expect(Added(0, "0", #5/2/2026 11:00:00 PM#) = speed(day1), "day 1 after closing")
+        Expect(Added(1, "0", #5/3/2026 3:00:00 AM#) = speed(day1), "day 2 before opening")
+        Expect(Added(1, "0", #5/3/2026 11:00:00 PM#) = speed(day1 + day2), "day 2 after closing")
+        Expect(Added(2, "0", #5/4/2026 3:00:00 AM#) = speed(day1 + day2), "day 3 before opening")
     End Sub
 
     Public Sub Test_ClockWindowPoolsDeleteAndAddToRace()
