@@ -158,9 +158,6 @@ Partial Public Class RaceEvaluation
         End If
     End Sub
 
-End Class
-
-Partial Public Class RaceEvaluation
 
     ''' <summary>
     ''' The second seconds digit completes the bird's clock time on the clock date. Its share of the
@@ -219,9 +216,6 @@ Partial Public Class RaceEvaluation
             e.Handled = True
         End If
     End Sub
-End Class
-
-Partial Public Class RaceEvaluation
 
     ''' <summary>
     ''' Unikon Clock: the chosen fancier's rows of the file become the lines that BenzingLiveData's
