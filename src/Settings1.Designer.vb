@@ -1,6 +1,7 @@
 ''' <summary>
-''' The program's own settings: the union's values that Module1 starts from, and those the menus
-''' change. Each can be set in VelriRel.exe.config.
+''' The program's own settings: the union's values that Module1 starts from and the Benzing Live
+''' address, which VelriRel.exe.config's applicationSettings can set, and IncludeJuniors, which the
+''' menu changes and saves for the user.
 ''' </summary>
 Partial Friend NotInheritable Class Settings1
     Inherits Global.System.Configuration.ApplicationSettingsBase
