@@ -23,13 +23,13 @@ Public Class CoordinateConverter
     End Sub
 
     ''' <summary>
-    ''' Returns Nothing for an empty or non-numeric field, degrees past the limit, or minutes or
+    ''' Returns Nothing for an empty or non-numeric field, a total past the limit, or minutes or
     ''' seconds of 60 or more.
     ''' </summary>
     Private Function ToDecimalDegrees(ByVal Degrees As String, ByVal Minutes As String, ByVal Seconds As String, ByVal Limit As Integer, ByVal Negative As Boolean) As Object
         If Not (IsNumeric(Degrees) And IsNumeric(Minutes) And IsNumeric(Seconds)) Then Return Nothing
         Dim D As Decimal = CDec(Degrees), M As Decimal = CDec(Minutes), S As Decimal = CDec(Seconds)
-        If D < 0 Or D > Limit Or M < 0 Or M >= 60 Or S < 0 Or S >= 60 Then Return Nothing
+        If D < 0 Or D + M / 60 + S / 3600 > Limit Or M < 0 Or M >= 60 Or S < 0 Or S >= 60 Then Return Nothing
         Dim Result As Decimal = Math.Round(D + M / 60 + S / 3600, 6)
         If Negative Then Result = -Result
         Return CDbl(Result)

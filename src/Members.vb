@@ -50,6 +50,11 @@ Partial Public Class Members
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding cannot read an empty box back as no value, as .NET does, so a member
+        ' without co-ordinates would keep the register from closing.
+        For Each box In New TextBox() {LatitudeTextBox, LongitudeTextBox}
+            AddHandler box.DataBindings(0).Parse, Sub(o, ev) If ev.Value = "" Then ev.Value = DBNull.Value
+        Next
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -71,14 +76,8 @@ Partial Public Class Members
         End Try
     End Sub
 
-End Class
-
-''' <summary>
-''' The member register: the list (TempMembers) shows all members, those found, or a club's
-''' members, and the selected member's details show in the bound fields.
-''' </summary>
-Partial Public Class Members
-
+    ' The member register: the list (TempMembers) shows all members, those found, or a club's
+    ' members, and the selected member's details show in the bound fields.
     Private Sub Members_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.MembersTableAdapter.Fill(Me.DataSet1.Members)
         Me.ClubsTableAdapter.Fill(Me.DataSet1.Clubs)
@@ -119,7 +118,7 @@ Partial Public Class Members
         ShowMembers(DataSet1.Members)
     End Sub
 
-    Private Sub ClubSearchComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClubSearchComboBox.DropDownClosed, ClubSearchComboBox.TextChanged
+    Private Sub ClubSearchComboBox_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClubSearchComboBox.DropDownClosed, ClubSearchComboBox.TextChanged, ClubSearchComboBox.SelectedIndexChanged
         ShowMembers(From m In DataSet1.Members Where m.ClubAbrev = ClubSearchComboBox.Text)
     End Sub
 
@@ -134,6 +133,13 @@ Partial Public Class Members
 
     Private Sub AcceptChangesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcceptChangesButton.Click
         Me.Validate()
+        ' Mono's ContainerControl.Validate is not implemented, so the focused box's value is
+        ' written here; Accept by Enter would drop it.
+        If ActiveControl IsNot Nothing Then
+            For Each b As Binding In ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        End If
         TempMembersMembersBindingSource.EndEdit()
         Try
             TableAdapterManager.UpdateAll(DataSet1)
@@ -180,11 +186,12 @@ Partial Public Class Members
     End Sub
 
     Private Sub GroupBox3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox3.Enter
-        AcceptButton = Button2
+        AcceptButton = AcceptChangesButton
     End Sub
 
     Private Sub TextBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Enter, LoftNameTextBox.Enter
         CType(sender, TextBox).SelectAll()
+        If sender Is TextBox1 Then AcceptButton = Button2
     End Sub
 
     Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Leave, LoftNameTextBox.Leave, MemberNoTextBox.Leave
@@ -207,6 +214,10 @@ Partial Public Class Members
     Private Sub PrintDistancesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintDistancesButton.Click
         ' The member's distance to every race point that has co-ordinates.
         Dim Member As DataSet1.MembersRow = CType(TempMembersMembersBindingSource.Current, DataRowView).Row
+        If Member.Latitude = Nothing Or Member.Longitude = Nothing Then
+            MsgBox("No Coordinates for Member !", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         DataSet1.Distances.Clear()
         For Each rp In From p In DataSet1.RacePoints Where p.Latitude <> 0 And p.Longitude <> 0
             DataSet1.Distances.Rows.Add(Member.MemberNo, Member.LoftName, rp.RacePoint, RaceEvaluation.CalcDistance(Member.Latitude, Member.Longitude, rp.Latitude, rp.Longitude))

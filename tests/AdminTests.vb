@@ -40,8 +40,7 @@ Module AdminTests
         mem.Button2.PerformClick()
         Expect(mem.TempMembersDataGridView.Rows.Count = 1 And mem.MemberNoTextBox.Text = "4", "the member found")
         mem.ClubSearchComboBox.SelectedIndex = mem.ClubSearchComboBox.FindStringExact("PTA")
-        Raise(mem.ClubSearchComboBox, "OnDropDownClosed", EventArgs.Empty)
-        Expect(mem.TempMembersDataGridView.Rows.Count = 3, "the club's three members")
+        Expect(mem.TempMembersDataGridView.Rows.Count = 3, "the club's three members on choosing the club")
         mem.ShowAllMembersButton.PerformClick()
         Expect(mem.TempMembersDataGridView.Rows.Count = 5, "Show All")
     End Sub
@@ -50,18 +49,24 @@ Module AdminTests
         Dim mem = Register()
         mem.AddMemberButton.PerformClick()
         Expect(mem.MemberNoTextBox.Text = "6", "the next member number, got " & mem.MemberNoTextBox.Text)
-        Edit(mem.SurnameTextBox, "Kruger")
         Edit(mem.LoftNameTextBox, "Epsilon Loft")
         mem.ComboBox1.SelectedIndex = mem.ComboBox1.FindStringExact("JHB")
         Expect(mem.ClubFullNameTextBox.Text = "Johannesburg Club" And mem.OrgFullNameTextBox.Text = "Test Union" And mem.OrgAbrevTextBox.Text = "TU", "the club fields filled")
-        mem.AcceptChangesButton.PerformClick()
+        ' The surname typed in the box that has focus, and Enter in the details.
+        mem.ActiveControl = mem.SurnameTextBox
+        mem.SurnameTextBox.Text = "Kruger"
+        Raise(mem.GroupBox1, "OnEnter", EventArgs.Empty)
+        mem.AcceptButton.PerformClick()
         Dim added = Saved().FirstOrDefault(Function(m) m.MemberNo = 6)
-        Expect(added IsNot Nothing AndAlso added.Surname = "Kruger" And added.ClubAbrev = "JHB" And added.ClubFullName = "Johannesburg Club", "the new member saved")
+        Expect(added IsNot Nothing AndAlso added.Surname = "Kruger" And added.ClubAbrev = "JHB" And added.ClubFullName = "Johannesburg Club", "the new member saved with the focused box's surname")
         Edit(mem.SurnameTextBox, "Changed")
         mem.CancelUpdateMemberButton.PerformClick()
         Expect(Saved().First(Function(m) m.MemberNo = 6).Surname = "Kruger" And Not mem.DataSet1.Members.Any(Function(m) m.Surname = "Changed"), "Cancel undoes the change")
+        ' Enter in the Find box finds.
         mem.TextBox1.Text = "kruger"
-        mem.Button2.PerformClick()
+        Raise(mem.TextBox1, "OnEnter", EventArgs.Empty)
+        mem.AcceptButton.PerformClick()
+        Expect(mem.TempMembersDataGridView.Rows.Count = 1, "the member found")
         Answers.Enqueue(DialogResult.No)
         mem.DeleteMemberButton.PerformClick()
         Expect(Saved().Count = 6, "No keeps the member")
@@ -79,9 +84,15 @@ Module AdminTests
         Expect(viewer.Rows.Count = 3 And VelriRel.My.MyProject.Forms.Reports.Visible, "the club's three members in the report window")
         mem.ShowAllMembersButton.PerformClick()
         mem.PrintDistancesButton.PerformClick()
-        Expect(viewer.Rows.Count = 1 AndAlso CDec(viewer.Rows(0).Cells("Distance").Value) = VelriRel.RaceEvaluation.CalcDistance(-25.75D, 28.19D, -32.35D, 22.58D), "the distance to Beaufort West")
+        Dim distance = VelriRel.RaceEvaluation.CalcDistance(-25.75D, 28.19D, -32.35D, 22.58D)
+        Expect(viewer.Rows.Count = 1 AndAlso CDec(viewer.Rows(0).Cells("Distance").Value) = distance, "the distance to Beaufort West")
+        mem.TextBox1.Text = "nel"
+        mem.Button2.PerformClick()
+        mem.PrintDistancesButton.PerformClick()
+        ExpectSaid("No Coordinates for Member !")
+        Expect(CDec(viewer.Rows(0).Cells("Distance").Value) = distance, "no distances printed for a member without co-ordinates")
         mem.Button1.PerformClick()
         Pump()
-        Expect(Child(Of VelriRel.Members)(VelriRel.My.MyProject.Forms.Form1) Is Nothing, "Menu closes the register")
+        Expect(Child(Of VelriRel.Members)(VelriRel.My.MyProject.Forms.Form1) Is Nothing, "Menu closes the register, with a member without co-ordinates shown")
     End Sub
 End Module

@@ -26,11 +26,11 @@ Module ConverterTests
 
     Public Sub Test_EmptyOrOutOfRangeFieldIsRefused()
         Dim cc = Converter()
-        For Each bad In {"26 60 0 S", "26 12 60 S", "26  30 S", "91 0 0 N"}
+        For Each bad In {"26 60 0 S,28 2 15 E", "26 12 60 S,28 2 15 E", "26  30 S,28 2 15 E", "90 30 0 N,28 2 15 E", "26 12 30 S,180 59 59 E"}
             Said.Clear()
-            Enter(cc, bad, "28 2 15 E")
+            Enter(cc, bad.Split(","c)(0), bad.Split(","c)(1))
             ExpectSaid("Minutes and Seconds below 60")
-            Expect(cc.LatitudeTextBox.Text = "", "no value for " & bad)
+            Expect(cc.LatitudeTextBox.Text = "" And cc.LongitudeTextBox.Text = "", "no value for " & bad)
         Next
     End Sub
 End Module
