@@ -881,8 +881,8 @@ Public Class BenzingLiveData
                     BirdsSetRow.Colour = ringelock.Colour
                     BirdsSetRow.Sex = ringelock.Sex
 
-                    ' A failed bird insert is cancelled without a message, so a rejected Birds row
-                    ' goes unreported.
+                    ' A failed bird insert (a bird already registered) is cancelled without a
+                    ' message, and the row leaves the table so that later birds still save.
                     Try
                         DataSet1.Birds.Rows.Add(BirdsSetRow)
                         fRaceEvaluation.BirdsBindingSource.EndEdit()
@@ -890,6 +890,7 @@ Public Class BenzingLiveData
                     Catch ex As Exception
 
                         fRaceEvaluation.BirdsBindingSource.CancelEdit()
+                        DataSet1.Birds.RejectChanges()
 
                     End Try
                 End If

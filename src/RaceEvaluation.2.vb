@@ -23,11 +23,11 @@ Partial Public Class RaceEvaluation
         Me.RaceProgramTableAdapter.Fill(Me.DataSet1.RaceProgram)
         ' Mono resolves a relation's binding source only when its parent has rows, so both are set
         ' again once the races are filled, the clock detail boxes bound anew, and the results
-        ' sorted then.
+        ' sorted then; without races the relation has no list to sort.
         Me.FKRaceProgramClockDetailBindingSource.DataMember = "FK_RaceProgram_ClockDetail"
         Me.FKRaceProgramRaceResultsBindingSource.DataMember = "FK_RaceProgram_RaceResults"
         Panel6.BindingContext = New BindingContext
-        Me.FKRaceProgramRaceResultsBindingSource.Sort = "Velocity DESC"
+        If DataSet1.RaceProgram.Count > 0 Then Me.FKRaceProgramRaceResultsBindingSource.Sort = "Velocity DESC"
         ' The form has no border and sits at the top-left corner of the screen.
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Location = New Point(0, 0)

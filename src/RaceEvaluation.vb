@@ -51,9 +51,12 @@ Partial Public Class RaceEvaluation
     Public Sub New()
         InitializeComponent()
         ' Mono's Binding constructor drops formattingEnabled, so the date formats are switched on
-        ' here; without them the times would lose their seconds.
+        ' here; without them the times would lose their seconds. Mono validates every child on
+        ' Close, and a day name ("ddd") cannot be read back into a date, so those boxes, which
+        ' only show the day, write nothing back; else they would cancel the close.
         For Each box In New TextBox() {LiberatedDTTextBox, RingInDTTextBox, RingOutDtTextBox, ClocDateTextBox, DarkHoursTextBox, TextBox1, TextBox2, TextBox3, TextBox4}
             box.DataBindings(0).FormattingEnabled = True
+            If box.DataBindings(0).FormatString = "ddd" Then box.DataBindings(0).DataSourceUpdateMode = DataSourceUpdateMode.Never
         Next
     End Sub
 

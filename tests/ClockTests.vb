@@ -128,6 +128,16 @@ Module ClockTests
         ExpectListed()
     End Sub
 
+    Public Sub Test_AddToRaceRegistersNewRingAfterRegisteredBird()
+        Environment.SetEnvironmentVariable("ECLOCK_DATA", Data("benzing-clock.d00"))
+        Clock("Benzing Clock")
+        Window().AddEclockToRaceButton.PerformClick()
+        Pump()
+        Dim birds As New VelriRel.DataSet1.BirdsDataTable
+        Call New VelriRel.DataSet1TableAdapters.BirdsTableAdapter().Fill(birds)
+        Expect(ResultsTests.Results().Count = 2 And birds.Any(Function(b) b.RingNo = "5678" And b.Letters = "ZA" And b.MemberNo = 1), "1234 (registered) and 5678 in the race, and 5678 in Birds")
+    End Sub
+
     ''' <summary>
     ''' Add To Race from the clock window for one bird clocked at the time, on the clock detail of
     ''' the day (0 to 2) with the variation; returns the velocity saved.

@@ -28,6 +28,23 @@ Module StartTests
         Expect(re.ClockDetailDataGridView.Rows.Count >= 1, "the clock detail")
         Expect(VelriRel.Day1CloseTime > #5/2/2026 5:00:00 PM# And VelriRel.Day1CloseTime < #5/2/2026 7:00:00 PM#, "day 1 closing after sunset, got " & VelriRel.Day1CloseTime)
         Expect(VelriRel.Day2OpenTime > #5/3/2026 6:00:00 AM# And VelriRel.Day2OpenTime < #5/3/2026 7:00:00 AM#, "day 2 opening before sunrise, got " & VelriRel.Day2OpenTime)
+        re.Button1.PerformClick()
+        Pump()
+        Expect(Child(Of VelriRel.RaceEvaluation)(VelriRel.My.MyProject.Forms.Form1) Is Nothing, "its Menu button closes it")
+    End Sub
+
+    Public Sub Test_NewDatabaseWithoutRacesOpensRaceEvaluation()
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Database())
+            c.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand("DELETE FROM RaceProgram", c).ExecuteNonQuery()
+        End Using
+        ' What the program's message loop would not catch, and so would end the program.
+        Dim thrown As Exception = Nothing
+        Dim uncaught As Threading.ThreadExceptionEventHandler = Sub(o, ev) thrown = ev.Exception
+        AddHandler Application.ThreadException, uncaught
+        Dim re = OpenRaceEvaluation()
+        RemoveHandler Application.ThreadException, uncaught
+        Expect(thrown Is Nothing And re.RaceNameComboBox.Items.Count = 0, "Race Evaluation open with no races, got " & If(thrown Is Nothing, "", thrown.Message))
     End Sub
 
     Public Sub Test_RaceWithoutCoordinatesOrClockDetailIsRefused()
