@@ -133,9 +133,7 @@ Module ClockTests
         Clock("Benzing Clock")
         Window().AddEclockToRaceButton.PerformClick()
         Pump()
-        Dim birds As New VelriRel.DataSet1.BirdsDataTable
-        Call New VelriRel.DataSet1TableAdapters.BirdsTableAdapter().Fill(birds)
-        Expect(ResultsTests.Results().Count = 2 And birds.Any(Function(b) b.RingNo = "5678" And b.Letters = "ZA" And b.MemberNo = 1), "1234 (registered) and 5678 in the race, and 5678 in Birds")
+        Expect(ResultsTests.Results().Count = 2 And ResultsTests.Birds().Any(Function(b) b.RingNo = "5678" And b.Letters = "ZA" And b.MemberNo = 1), "1234 (registered) and 5678 in the race, and 5678 in Birds")
     End Sub
 
     ''' <summary>

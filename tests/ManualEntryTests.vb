@@ -61,12 +61,9 @@ Module ManualEntryTests
         re.RingNoTextBox.Text = "777"
         re.ClubR2CheckBox.Checked = True
         re.AddToRaceButton.PerformClick()
-        Dim saved As New VelriRel.DataSet1.RaceResultsDataTable
-        Call New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter().Fill(saved)
+        Dim saved = ResultsTests.Results()
         Expect(saved.Count = 1 AndAlso saved(0).Velocity = Math.Round(720000D * 60 / 10799, 5) And saved(0).ClubPools = "R2" And saved(0).Club = "PTA" And saved(0).BirdClockDT = #5/2/2026 10:00:00 AM#, "the result saved")
-        Dim birds As New VelriRel.DataSet1.BirdsDataTable
-        Call New VelriRel.DataSet1TableAdapters.BirdsTableAdapter().Fill(birds)
-        Expect(birds.Any(Function(b) b.RingNo = "777" And b.MemberNo = 1), "the bird saved")
+        Expect(ResultsTests.Birds().Any(Function(b) b.RingNo = "777" And b.MemberNo = 1), "the bird saved")
         Expect(re.DataGridView1.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(re.RingNoDataGridViewTextBoxColumn.Index).Value) = "777"), "the results grid shows it")
         Expect(re.RingNoTextBox.Text = "" And Not re.AddToRaceButton.Enabled, "the entry cleared")
 
@@ -82,11 +79,9 @@ Module ManualEntryTests
 
         Answers.Enqueue(DialogResult.No)
         re.DeleteBirdButton.PerformClick()
-        Call New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter().Fill(saved)
-        Expect(saved.Count = 1, "No keeps the result")
+        Expect(ResultsTests.Results().Count = 1, "No keeps the result")
         re.DeleteBirdButton.PerformClick()
-        Call New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter().Fill(saved)
-        Expect(saved.Count = 0, "Remove Selected Bird deletes it")
+        Expect(ResultsTests.Results().Count = 0, "Remove Selected Bird deletes it")
     End Sub
 
     Public Sub Test_VariationShareAndItsLimit()

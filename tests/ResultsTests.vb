@@ -6,6 +6,12 @@ Module ResultsTests
         Return table
     End Function
 
+    Function Birds() As VelriRel.DataSet1.BirdsDataTable
+        Dim table As New VelriRel.DataSet1.BirdsDataTable
+        Call New VelriRel.DataSet1TableAdapters.BirdsTableAdapter().Fill(table)
+        Return table
+    End Function
+
     Function Participants() As VelriRel.DataSet1.ParticipantsDataTable
         Dim table As New VelriRel.DataSet1.ParticipantsDataTable
         Call New VelriRel.DataSet1TableAdapters.ParticipantsTableAdapter().Fill(table)
