@@ -181,6 +181,14 @@ Partial Public Class Members
         Next
     End Sub
 
+    Private Sub ComboBox1_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectionChangeCommitted, ComboBox4.SelectionChangeCommitted
+        ' Mono keeps the box's text when the item clicked is the one already selected, and raises
+        ' no TextChanged when the text is set to it, so the chosen item is put in the box here.
+        Dim Box As ComboBox = sender
+        Box.Text = Box.GetItemText(Box.SelectedItem)
+        If Box Is ComboBox1 Then ComboBox1_TextChanged(sender, e)
+    End Sub
+
     Private Sub GroupBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
         AcceptButton = AcceptChangesButton
     End Sub

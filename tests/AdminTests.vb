@@ -50,15 +50,20 @@ Module AdminTests
         mem.AddMemberButton.PerformClick()
         Expect(mem.MemberNoTextBox.Text = "6", "the next member number, got " & mem.MemberNoTextBox.Text)
         Edit(mem.LoftNameTextBox, "Epsilon Loft")
-        mem.ComboBox1.SelectedIndex = mem.ComboBox1.FindStringExact("JHB")
-        Expect(mem.ClubFullNameTextBox.Text = "Johannesburg Club" And mem.OrgFullNameTextBox.Text = "Test Union" And mem.OrgAbrevTextBox.Text = "TU", "the club fields filled")
+        ' The first club, and the Section 2 item the box already holds, clicked in their lists and left.
+        For Each box In {mem.ComboBox1, mem.ComboBox4}
+            box.SelectedIndex = 0
+            Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
+            Raise(box, "OnValidating", New ComponentModel.CancelEventArgs())
+        Next
+        Expect(mem.ClubFullNameTextBox.Text = "Pretoria Racing Club" And mem.OrgFullNameTextBox.Text = "Test Union" And mem.OrgAbrevTextBox.Text = "TU", "the club fields filled")
         ' The surname typed in the box that has focus, and Enter in the details.
         mem.ActiveControl = mem.SurnameTextBox
         mem.SurnameTextBox.Text = "Kruger"
         Raise(mem.GroupBox1, "OnEnter", EventArgs.Empty)
         mem.AcceptButton.PerformClick()
         Dim added = Saved().FirstOrDefault(Function(m) m.MemberNo = 6)
-        Expect(added IsNot Nothing AndAlso added.Surname = "Kruger" And added.ClubAbrev = "JHB" And added.ClubFullName = "Johannesburg Club", "the new member saved with the focused box's surname")
+        Expect(added IsNot Nothing AndAlso added.Surname = "Kruger" And added.ClubAbrev = "PTA" And added.ClubFullName = "Pretoria Racing Club" And added.PostalAdr2 = "Central", "the new member saved with the focused box's surname")
         Edit(mem.SurnameTextBox, "Changed")
         mem.CancelUpdateMemberButton.PerformClick()
         Expect(Saved().First(Function(m) m.MemberNo = 6).Surname = "Kruger" And Not mem.DataSet1.Members.Any(Function(m) m.Surname = "Changed"), "Cancel undoes the change")
