@@ -521,6 +521,7 @@ Public Class BenzingLiveData
             xmlFile = Xml.XmlReader.Create(theFile, New Xml.XmlReaderSettings())
 
             DataSet1.NewTOpigeonClockTimes.ReadXml(xmlFile)
+            xmlFile.Close()
 
             Dim NTTimes = From n In DataSet1.NewTOpigeonClockTimes
             Dim RaceyNumber As String
@@ -736,7 +737,7 @@ Public Class BenzingLiveData
                         If newclockDateTime > Day2CloseTime Then
                             PigeonClockTime = Day3OpenTime
                             W_Variasie = 0
-                            DonkerUre = TimeValue(Day3DarkHours)
+                            DonkerUre = Day3DarkHours
                         End If
                     End If
                 End If
@@ -745,7 +746,7 @@ Public Class BenzingLiveData
                     If newclockDateTime < Day3OpenTime Then
                         PigeonClockTime = Day3OpenTime
                         W_Variasie = 0
-                        DonkerUre = TimeValue(Day3DarkHours)
+                        DonkerUre = Day3DarkHours
                     End If
                 End If
 
@@ -805,7 +806,7 @@ Public Class BenzingLiveData
                         OldMember.ClockStartDT = fRaceEvaluation.RingInDTTextBox.Text
                         OldMember.ClockStopDT = fRaceEvaluation.RingOutDtTextBox.Text
                         OldMember.BirdClockDT = PigeonClockTime
-                        OldMember.DarkHours = DateValue(fRaceEvaluation.LiberatedDTTextBox.Text) & " " & TimeValue(DonkerUre)
+                        OldMember.DarkHours = DateValue(fRaceEvaluation.LiberatedDTTextBox.Text).AddTicks(DonkerUre.Ticks)
                         OldMember.ClubPools = ClubPools
                         OldMember.FedPools = FedPools
                         OldMember.UnionPools = UnionPools
@@ -851,7 +852,7 @@ Public Class BenzingLiveData
                     DataSetRow.ClockStartDT = fRaceEvaluation.RingInDTTextBox.Text
                     DataSetRow.ClockStopDT = fRaceEvaluation.RingOutDtTextBox.Text
                     DataSetRow.BirdClockDT = PigeonClockTime
-                    DataSetRow.DarkHours = DateValue(fRaceEvaluation.LiberatedDTTextBox.Text) & " " & TimeValue(DonkerUre)
+                    DataSetRow.DarkHours = DateValue(fRaceEvaluation.LiberatedDTTextBox.Text).AddTicks(DonkerUre.Ticks)
                     DataSetRow.ClubPools = ClubPools
                     DataSetRow.FedPools = FedPools
                     DataSetRow.UnionPools = UnionPools

@@ -41,12 +41,15 @@ Public Class Form1
         If Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern <> "dd/MM/yyyy" Then
             MsgBox("Your PC is not set to the correct Date Format. Please change your date format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Exit Sub
         ElseIf Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern <> "HH:mm:ss" Then
             MsgBox("Your PC is not set to the correct Time Format. Please change your Time format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Exit Sub
         ElseIf Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator <> "." Then
             MsgBox("Your PC is not set to the correct Number Format. Please change your Number format settings in 'Control Panel'" & vbCrLf & "Contact your Race Secretary for more info")
             Application.Exit()
+            Exit Sub
         End If
         ' The menu child is opened first and is the one form the import handlers leave open,
         ' matched by the name "Menu".

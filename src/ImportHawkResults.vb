@@ -14,8 +14,9 @@ Public Class ImportHawkResults
 
         End If
         ' The date part comes from the picker and the time part from the three text boxes. The
-        ' string is converted to Date using the current culture.
-        Libtime = DateValue(DateTimePicker1.Value) & " " & LibHoursTxt.Text & ":" & LibMinutesTxt.Text & ":" & LibSecondsTxt.Text
+        ' string is converted to Date using the current culture. An empty box leaves Libtime
+        ' Nothing, which the check below reports.
+        If LibHoursTxt.Text = "" Or LibMinutesTxt.Text = "" Or LibSecondsTxt.Text = "" Then Libtime = Nothing Else Libtime = DateValue(DateTimePicker1.Value) & " " & LibHoursTxt.Text & ":" & LibMinutesTxt.Text & ":" & LibSecondsTxt.Text
         Racemonth = Libtime.Month
         If Libtime = Nothing Then
             MsgBox("You must provide the Liberation Date & Time !")
@@ -44,6 +45,7 @@ Public Class ImportHawkResults
                     Exit For
                 Else
                     MsgBox(" there are no club for '" & ClubNameComboBox.Text & "' in the XML file you are trying to import !")
+                    textReader.Close()
                     Exit Sub
                 End If
             Next
@@ -115,57 +117,61 @@ Public Class ImportHawkResults
         Dim readx As XmlReader
         readx = XmlReader.Create(xml, New XmlReaderSettings())
         rs.ReadXml(readx)
+        readx.Close()
 
         For Each dt As DataTable In rs.Tables
             For Each rw As DataRow In dt.Rows
-                Dim NewRow = DataSet1.RaceResults.NewRaceResultsRow()
-                NewRow.RaceName = RaceNameComboBox.Text
-                NewRow.MemberNo = rw(4)
-                NewRow.LoftName = rw(5)
-
-                NewRow.RingNo = rw(16)
-                NewRow.Letters = rw(17)
-                NewRow.Year = rw(18)
-                NewRow.Colour = rw(19)
-                ' Hen "F" is stored as "H", while "M" and "C" are both stored as "C". Any other
-                ' code leaves Sex unset.
-                Select Case rw(20)
-                    Case "F"
-                        NewRow.Sex = "H"
-                    Case "M"
-                        NewRow.Sex = "C"
-                    Case "C"
-                        NewRow.Sex = "C"
-                End Select
-                NewRow.Club = rw(7)
-                NewRow.Union = union
-                NewRow.Fed = SelectedClubDiv
-                NewRow.Velocity = rw(15)
-                NewRow.Distance = rw(11)
-                NewRow.Variation = rw(21)
-                NewRow.ReleaseDT = Libtime
-
-                ' Only the day comes from the file (column 13). The month and year always come
-                ' from the liberation date, and the "d/M/yyyy" string is converted using the
-                ' current culture.
-                Dim transferdate As Date = rw(13) & "/" & Libtime.Month & "/" & Libtime.Year
-                Dim transfertime As Date
-                transfertime = ConvertTime(rw(12)).Hours & ":" & ConvertTime(rw(12)).Minutes & ":" & ConvertTime(rw(12)).Seconds
-
-                NewRow.BirdClockDT = transferdate & " " & transfertime
-
-
-                ' Each bird is saved on its own. A failed insert is cancelled without a message,
-                ' but the row still adds to the count shown in the status bar.
+                ' Each bird is read and saved on its own. A bird that cannot be read or saved is
+                ' reported and taken out of the table, and only saved birds add to the count
+                ' shown in the status bar.
                 Try
+                    Dim NewRow = DataSet1.RaceResults.NewRaceResultsRow()
+                    NewRow.RaceName = RaceNameComboBox.Text
+                    NewRow.MemberNo = rw(4)
+                    NewRow.LoftName = rw(5)
+
+                    NewRow.RingNo = rw(16)
+                    NewRow.Letters = rw(17)
+                    NewRow.Year = rw(18)
+                    NewRow.Colour = rw(19)
+                    ' Hen "F" is stored as "H", while "M" and "C" are both stored as "C". Any other
+                    ' code leaves Sex unset.
+                    Select Case rw(20)
+                        Case "F"
+                            NewRow.Sex = "H"
+                        Case "M"
+                            NewRow.Sex = "C"
+                        Case "C"
+                            NewRow.Sex = "C"
+                    End Select
+                    NewRow.Club = rw(7)
+                    NewRow.Union = union
+                    NewRow.Fed = SelectedClubDiv
+                    NewRow.Velocity = rw(15)
+                    NewRow.Distance = rw(11)
+                    NewRow.Variation = rw(21)
+                    NewRow.ReleaseDT = Libtime
+
+                    ' Only the day comes from the file (column 13). The month and year come from
+                    ' the liberation date, or from the next month when that day comes before the
+                    ' liberation, and the "d/M/yyyy" string is converted using the current culture.
+                    Dim transferdate As Date = rw(13) & "/" & Libtime.Month & "/" & Libtime.Year
+                    If transferdate < DateValue(Libtime) Then transferdate = DateAdd(DateInterval.Month, 1, transferdate)
+                    Dim transfertime As Date
+                    transfertime = ConvertTime(rw(12)).Hours & ":" & ConvertTime(rw(12)).Minutes & ":" & ConvertTime(rw(12)).Seconds
+
+                    NewRow.BirdClockDT = transferdate & " " & transfertime
+
+
                     DataSet1.RaceResults.Rows.Add(NewRow)
                     RaceResultsBindingSource.EndEdit()
                     RaceResultsTableAdapter.Update(DataSet1.RaceResults)
+                    count = count + 1
                 Catch ex As Exception
                     RaceResultsBindingSource.CancelEdit()
-
+                    DataSet1.RaceResults.RejectChanges()
+                    MsgBox(ex.Message)
                 End Try
-                count = count + 1
 
                 ToolStripStatusLabel1.Text = "Importing:" & count
 
@@ -253,9 +259,9 @@ Public Class ImportHawkResults
             LibSecondsTxt.Focus()
             Exit Sub
         End If
-        ' This sets only the time of day. Button2 rebuilds Libtime with the picker's date before
-        ' the import uses it.
-        Libtime = LibHoursTxt.Text & ":" & LibMinutesTxt.Text & ":" & LibSecondsTxt.Text
+        ' This sets only the time of day, once all three boxes are filled. Button2 rebuilds Libtime
+        ' with the picker's date before the import uses it.
+        If LibHoursTxt.Text <> "" And LibMinutesTxt.Text <> "" And LibSecondsTxt.Text <> "" Then Libtime = LibHoursTxt.Text & ":" & LibMinutesTxt.Text & ":" & LibSecondsTxt.Text
     End Sub
     ''' <summary>
     ''' The clock value is hundredths of a second since midnight, so it is divided by 8,640,000 to

@@ -188,7 +188,7 @@ Partial Public Class RaceEvaluation
         ElseIf (RaceDay = 1 And newclockDateTime > Day2CloseTime) Or (RaceDay = 2 And newclockDateTime < Day3OpenTime) Then
             PigeonClockTime = Day3OpenTime
             W_Variasie = 0
-            DonkerUre = TimeValue(Day3DarkHours)
+            DonkerUre = Day3DarkHours
         End If
 
         KlokDagTyd = PigeonClockTime

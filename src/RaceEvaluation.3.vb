@@ -42,8 +42,8 @@ Partial Public Class RaceEvaluation
             Dim RacePointsCoords As EnumerableRowCollection(Of RacePointsRow)
             Dim DistKm, MemLat, MemLong, RaceLat, RaceLong As Decimal
 
-            ' A failure in this block shows its message and clears the loft name, but execution
-            ' then continues to the clock-source steps below.
+            ' A failure in this block shows its message, clears the loft name and the distance,
+            ' and ends the handler before the clock-source steps below.
             Try
 
                 Dim MemberCoords = From row In DataSet1.Members Where row.MemberNo = MemberNoTextBox.Text Select row
@@ -123,7 +123,9 @@ Partial Public Class RaceEvaluation
 
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
                 LoftNameTextBox.Clear()
+                DistanceTextBox.Clear()
                 MemberNoTextBox.Focus()
+                Exit Sub
 
             End Try
 
@@ -152,9 +154,9 @@ Partial Public Class RaceEvaluation
             End If
             Dim MemberContent = From Row In DataSet1.Members Where Row.MemberNo Like MemberNoTextBox.Text Select Row
 
-            ' And does not short-circuit, so BenzingLivePW.Length is read whatever the input mode.
-            ' A TopigeonManager key must be exactly seven characters.
-            If InputModeComboBox.Text = "TopigeonManager" And MemberContent.First.BenzingLivePW.Length <> 7 Then
+            ' AndAlso reads the member's BenzingLivePW in TopigeonManager mode alone. A TopigeonManager
+            ' key must be exactly seven characters.
+            If InputModeComboBox.Text = "TopigeonManager" AndAlso MemberContent.First.BenzingLivePW.Length <> 7 Then
 
                 MsgBox("There are no TopigeonManager Key set for " & MemberContent.First.LoftName & " !", MsgBoxStyle.OkOnly)
                 MemberNoTextBox.Clear()
@@ -165,7 +167,7 @@ Partial Public Class RaceEvaluation
                 Exit Sub
 
             End If
-            If InputModeComboBox.Text = "TopigeonManager" And MemberContent.First.BenzingLivePW.Length = 7 Then
+            If InputModeComboBox.Text = "TopigeonManager" AndAlso MemberContent.First.BenzingLivePW.Length = 7 Then
                 ' Same as the Benzing clock: an old file is removed so that only a fresh download
                 ' passes the check below.
                 If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\TopigeonClockDownload.xml") Then
@@ -232,6 +234,7 @@ Partial Public Class RaceEvaluation
 
                 ' BASE
                 ds.ReadXml(readXml)
+                readXml.Close()
 
                 ACodeNew = ""
                 RCodeNew = ""
@@ -457,6 +460,7 @@ Partial Public Class RaceEvaluation
                     End If
                     readxmlUnikon = Xml.XmlReader.Create(UnikonPath, New Xml.XmlReaderSettings())
                     UnikonDS.ReadXml(readxmlUnikon)
+                    readxmlUnikon.Close()
                     Label25.Visible = True
                     ComboBox1.Visible = True
 

@@ -84,7 +84,7 @@ Partial Public Class RaceEvaluation
             If SAL > 0 Then
                 COSM = (-(COSM) / SAL) + COSC
                 COS2M = ((COSM * COSM) * 2) - 1
-                D = (((((-3 * (SAL + 4)) * E) + 4) * SAL) * E) / 16
+                D = ((((((-3 * SAL) + 4) * E) + 4) * SAL) * E) / 16
                 SD = X
                 X = (((((COS2M * COSC) * D) + COSM) * E6) * D + C) * COSLM
                 X = ((1 - D) * X * E) + BOGLON2 - BOGLON1
@@ -353,7 +353,7 @@ Partial Public Class RaceEvaluation
     End Sub
 
     Private Sub SexTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SexTextBox.KeyUp
-        If ColourTextBox.Text <> Nothing Then
+        If SexTextBox.Text <> Nothing Then
             If e.KeyCode = Keys.Enter Then
                 ClockHoursTxt.Focus()
             End If

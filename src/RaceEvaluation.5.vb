@@ -109,10 +109,10 @@ Partial Public Class RaceEvaluation
 
         'combine the release date with the hours of darkness
         Dim CombineDTTemp = ""
-        ' DateValue keeps only the date of the release text and TimeValue only the time of
-        ' DonkerUre, and the two are joined as text in the current culture's format. Either call
-        ' throws InvalidCastException when its text is not a valid date or time.
-        CombineDTTemp = DateValue(LiberatedDTTextBox.Text) & " " & TimeValue(DonkerUre)
+        ' DateValue keeps only the date of the release text, and DonkerUre, counted from midnight of
+        ' 1 January of year 1, is added to it whole, so dark hours past 24 hours run into the next
+        ' day. DateValue throws InvalidCastException when its text is not a valid date.
+        CombineDTTemp = DateValue(LiberatedDTTextBox.Text).AddTicks(DonkerUre.Ticks)
         Dim Combine2 = (CombineDTTemp)
 
 
@@ -190,7 +190,7 @@ Partial Public Class RaceEvaluation
             Me.FKRaceProgramRaceResultsBindingSource.CancelEdit()
             ' If the row was added but the save failed, this finds that row again, rewrites its
             ' fields and retries the save once, showing any error from the retry. When there is no
-            ' single match, the first error is not reported.
+            ' single match, the first error is shown.
             Dim SingleRecordCheck3 As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From DC3 In DataSet1.RaceResults.Where(Function(RC3) RC3.RaceName = RaceNameComboBox.Text _
                   And RC3.RingNo = RingNoTextBox.Text And RC3.Letters = LettersTextBox.Text _
                   And RC3.Year = YearTextBox.Text)
@@ -242,6 +242,8 @@ Partial Public Class RaceEvaluation
                         MsgBox(exc.Message)
                         Me.FKRaceProgramRaceResultsBindingSource.CancelEdit()
                     End Try
+                Else
+                    MsgBox(ex.Message)
                 End If
         End Try
 

@@ -49,9 +49,10 @@ Partial Public Class RaceEvaluation
         varStartCon2 = DateAdd("n", -MinutesBeforeSunrise, varTime22)
         ' Adds the first night's minutes, so Day3DarkHours is the running total over both nights,
         ' for example 660 + 650 = 1310 shows as 21:50. The week arguments have no effect on a
-        ' minute interval.
+        ' minute interval. The total is counted from midnight of 1 January of year 1, so a total
+        ' past 24 hours, such as 1500, goes on into 2 January (01:00) instead of wrapping.
         varTotalMin2 = DateDiff("n", varConDate2, varStartCon2, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + varTotalMin
-        varSession = DateValue(varDate2) & " " & TimeValue(TimeSerial(0, varTotalMin2, 0))
+        varSession = DateAdd("n", varTotalMin2, TimeValue("00:00:00"))
         Day2CloseTime = varConDate2
         Day3OpenTime = varStartCon2
         Day3DarkHours = varSession
@@ -209,7 +210,7 @@ Partial Public Class RaceEvaluation
             Dim jss As New System.Web.Script.Serialization.JavaScriptSerializer()
             Dim files As jsonImageArray = jss.Deserialize(Of jsonImageArray)(fileStringVar)
             ' A reply without a file list makes the loop throw. The raw reply text then decides
-            ' which message, if any, is shown.
+            ' which message is shown, the reply itself when it is neither known case.
             Try
                 For Each F As jsonImage In files.files
                     ' File contents are joined in the order returned, with nothing between them.
@@ -219,6 +220,7 @@ Partial Public Class RaceEvaluation
                 PleaseWaitPanel.Visible = False
                 If s.Contains("""files_count"":0") Then MsgBox("No Winspeed files found !")
                 If s.Contains("token not valid") Then MsgBox("Ivalid Token")
+                If Not s.Contains("""files_count"":0") And Not s.Contains("token not valid") Then MsgBox(s)
                 response.Close()
                 VariationTextBox.Focus()
                 MemberNoTextBox.Focus()

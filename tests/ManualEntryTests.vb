@@ -82,6 +82,19 @@ Module ManualEntryTests
         Expect(ResultsTests.Results().Count = 1, "No keeps the result")
         re.DeleteBirdButton.PerformClick()
         Expect(ResultsTests.Results().Count = 0, "Remove Selected Bird deletes it")
+
+        ' A bird a club's file brought in with its letters in lower case: the save fails, and says so.
+        Dim imported = ResultsTests.Results()
+        Dim lower = imported.NewRaceResultsRow()
+        lower.RaceName = "BW Young Birds" : lower.RingNo = "888" : lower.Letters = "ab" : lower.Year = "26" : lower.MemberNo = 1
+        imported.Rows.Add(lower)
+        Call New VelriRel.DataSet1TableAdapters.RaceResultsTableAdapter().Update(imported)
+        re = Entry()
+        re.RingNoTextBox.Text = "888" : re.LettersTextBox.Text = "AB" : re.YearTextBox.Text = "26" : re.ColourTextBox.Text = "BB" : re.SexTextBox.Text = "C"
+        Velocity(re, "11:00:00")
+        re.AddToRaceButton.PerformClick()
+        ExpectSaid("already present")
+        Expect(ResultsTests.Results().Count = 1, "nothing saved")
     End Sub
 
     Public Sub Test_VariationShareAndItsLimit()
@@ -106,6 +119,15 @@ Module ManualEntryTests
         ExpectVelocity(Velocity(Entry(2), "03:00:00"), day1 + day2)
         ' Inside day 2's window the clock detail's own dark hours (none here) apply.
         ExpectVelocity(Velocity(Entry(1, "0"), "10:00:00"), DateDiff("s", Release, #5/3/2026 10:00:00 AM#))
+        ' In June the two nights come to more than 24 hours, and all of them still come off.
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Database())
+            c.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand("UPDATE ClockDetail SET ClockStartDT = datetime(ClockStartDT, '+49 days'), ClockStopDT = datetime(ClockStopDT, '+49 days'), BirdClockDate = datetime(BirdClockDate, '+49 days'), ReleaseDT = datetime(ReleaseDT, '+49 days'); UPDATE RaceProgram SET RaceMonth = '06'", c).ExecuteNonQuery()
+        End Using
+        re = Entry(1)
+        Dim nights = DateDiff("s", VelriRel.Day1CloseTime, VelriRel.Day2OpenTime) + DateDiff("s", VelriRel.Day2CloseTime, VelriRel.Day3OpenTime)
+        Expect(nights > 86400, "winter nights, got " & nights)
+        ExpectVelocity(Velocity(re, "23:00:00"), DateDiff("s", Release.AddDays(49), VelriRel.Day3OpenTime) - nights)
     End Sub
 
     Public Sub Test_MemberNumberKeysAndSearch()

@@ -18,7 +18,7 @@ Module ResultsTests
         Return table
     End Function
 
-    Function HawkImport(ByVal main As VelriRel.Form1, ByVal club As String, ByVal members As String, Optional ByVal race As String = "BW Young Birds") As VelriRel.ImportHawkResults
+    Function HawkImport(ByVal main As VelriRel.Form1, ByVal club As String, ByVal members As String, Optional ByVal race As String = "BW Young Birds", Optional ByVal release As Date = #5/2/2026#, Optional ByVal seconds As String = "00", Optional ByVal file As String = Nothing) As VelriRel.ImportHawkResults
         main.ImportResultsFromHawkFileToolStripMenuItem.PerformClick()
         Pump()
         Dim imp = Child(Of VelriRel.ImportHawkResults)(main)
@@ -26,9 +26,10 @@ Module ResultsTests
         imp.ClubNameComboBox.SelectedIndex = imp.ClubNameComboBox.FindStringExact(club)
         imp.TextBox1.Text = members
         imp.TextBox2.Text = "40"
-        imp.DateTimePicker1.Value = #5/2/2026#
-        imp.LibHoursTxt.Text = "07" : imp.LibMinutesTxt.Text = "00" : imp.LibSecondsTxt.Text = "00"
-        Files.Enqueue(Data("hawk.xml"))
+        imp.DateTimePicker1.Value = release
+        imp.LibHoursTxt.Text = "07" : imp.LibMinutesTxt.Text = "00" : imp.LibSecondsTxt.Text = seconds
+        Files.Clear()
+        Files.Enqueue(If(file, Data("hawk.xml")))
         imp.Button2.PerformClick()
         Pump()
         Return imp
@@ -44,6 +45,9 @@ Module ResultsTests
         Expect(hen.Sex = "H" And r.First(Function(x) x.RingNo = "4322").Sex = "C", "F stored as H and M as C")
         Expect(hen.BirdClockDT = #5/2/2026 12:29:59 PM# And hen.ReleaseDT = #5/2/2026 7:00:00 AM# And hen.Velocity = 1480.123D And hen.Distance = 812345 And hen.Union = "Test Union" And hen.Fed = "North Fed", "the bird's result, clocked " & hen.BirdClockDT)
         Expect(Participants().Single(Function(p) p.RaceName = "BW Young Birds" And p.Club = "PTA").Members = 12, "the club's participants updated")
+        ' Released on a month's last day, the birds clocked on the 2nd arrive in the next month.
+        HawkImport(main, "PTA", "12", "No Clock Race", #6/30/2026#)
+        Expect(Results().First(Function(x) x.RaceName = "No Clock Race").BirdClockDT = #7/2/2026 12:29:59 PM#, "clocked in July")
     End Sub
 
     Public Sub Test_HawkImportErrors()
@@ -55,6 +59,14 @@ Module ResultsTests
         Dim imp = HawkImport(main, "PTA", "5", "")
         ExpectSaid("You must select the Race Name and the Club !")
         Expect(Results().Count = 0, "nothing imported")
+        HawkImport(main, "PTA", "5", seconds:="")
+        ExpectSaid("You must provide the Liberation Date & Time !")
+        ' A bird whose clock time cannot be read is reported and left out; the other is imported.
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "bad-time.xml")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(Data("hawk.xml")).Replace("4560000", "x"))
+        imp = HawkImport(main, "PTA", "5", file:=file)
+        ExpectSaid("Import Complete !")
+        Expect(Said.Where(Function(m) m.Contains("""x""")).Count = 1 And Results().Count = 1 And imp.ToolStripStatusLabel1.Text = "Importing:1" And imp.Cursor Is Cursors.Default, "one bird imported, got " & Results().Count & " " & imp.ToolStripStatusLabel1.Text)
     End Sub
 
     Sub Export(ByVal main As VelriRel.Form1, ByVal file As String)

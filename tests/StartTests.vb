@@ -70,6 +70,11 @@ Module StartTests
         Press(re.MemberNoTextBox, Keys.Return)
         Expect(re.LoftNameTextBox.Text = "Alpha Loft", "the loft name")
         Expect(re.DistanceTextBox.Text = CStr(re.CalcDistance(-25.75D, 28.19D, -32.35D, 22.58D)) And Val(re.DistanceTextBox.Text) > 800000, "the distance in metres, got " & re.DistanceTextBox.Text)
+        ' "01" is member 1 too; only TopigeonManager reads the member's key.
+        re.InputModeComboBox.SelectedIndex = re.InputModeComboBox.FindStringExact("Manual Input")
+        re.MemberNoTextBox.Text = "01"
+        Press(re.MemberNoTextBox, Keys.Return)
+        Expect(re.VariationTextBox.Focused, "the variation next for member 01")
     End Sub
 
     Public Sub Test_MemberNumberErrors()
