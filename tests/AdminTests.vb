@@ -1,4 +1,4 @@
-''' <summary>Issue 6: the password dialog and the Members register behind it.</summary>
+''' <summary>The password dialog and the Members register behind it.</summary>
 Module AdminTests
     Sub TypePassword(ByVal password As String)
         Actions.Enqueue(Sub(f)

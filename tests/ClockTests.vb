@@ -1,4 +1,4 @@
-''' <summary>Issue 4: every input mode into the clock window, and Add To Race from it.</summary>
+''' <summary>Every input mode into the clock window, and Add To Race from it.</summary>
 Module ClockTests
     ''' <summary>
     ''' TauRIS Club's race folder, under the working directory here. Mono lists the program's

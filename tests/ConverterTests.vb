@@ -1,4 +1,4 @@
-''' <summary>Issue 7: the Co-ordinate Format Converter.</summary>
+''' <summary>The Co-ordinate Format Converter.</summary>
 Module ConverterTests
     Function Converter() As VelriRel.CoordinateConverter
         Dim main = Start()

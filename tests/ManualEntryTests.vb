@@ -1,4 +1,4 @@
-''' <summary>Issue 3: a bird entered by hand, its velocity, Add To Race and the member search.</summary>
+''' <summary>A bird entered by hand, its velocity, Add To Race and the member search.</summary>
 Module ManualEntryTests
     Const Release As Date = #5/2/2026 7:00:00 AM#
 

@@ -1,4 +1,4 @@
-''' <summary>Issue 5: results files in and out, and Race Admin.</summary>
+''' <summary>Results files in and out, and Race Admin.</summary>
 Module ResultsTests
     Function Results() As VelriRel.DataSet1.RaceResultsDataTable
         Dim table As New VelriRel.DataSet1.RaceResultsDataTable

@@ -1,4 +1,4 @@
-''' <summary>Issue 2: the start, the Menu, Race Evaluation and a member's distance.</summary>
+''' <summary>The start, the Menu, Race Evaluation and a member's distance.</summary>
 Module StartTests
     Function OpenRaceEvaluation() As VelriRel.RaceEvaluation
         Dim main = Start()
