@@ -74,7 +74,7 @@ Public Class BenzingLiveData
         Dim Lines() As String
         Dim RingNo, Years, Letters, Colour, Sex As String
         Dim FanciersName As String = ""
-        Dim PigeonClockTimeDegree As String
+        Dim PigeonClockText As String
         Dim PigeonClockTime As Date
         Dim LineNo As Integer
         Dim MasterClockTime As Date
@@ -320,20 +320,20 @@ Public Class BenzingLiveData
 
 
             RaceNumberTextBox.Text = Lines(2)
-            Dim ClockSting() As String = Nothing
+            Dim ClockFields() As String = Nothing
             For y = 3 To 1000
                 ' Split on a single space yields empty fields for repeated spaces, so fields must
                 ' be separated by exactly one space.
-                ClockSting = Split(Lines.ElementAt(y), " ")
+                ClockFields = Split(Lines.ElementAt(y), " ")
                 If Lines.ElementAt(y).Contains("------") Then Continue For
                 If Lines.ElementAt(y) = Nothing Then Exit For
 
-                Years = ClockSting(0)
-                Letters = ClockSting(1)
-                RingNo = ClockSting(2)
-                Sex = ClockSting(3)
-                ClockingDate = ClockSting(4) & " " & ClockSting(5)
-                Colour = ClockSting(6)
+                Years = ClockFields(0)
+                Letters = ClockFields(1)
+                RingNo = ClockFields(2)
+                Sex = ClockFields(3)
+                ClockingDate = ClockFields(4) & " " & ClockFields(5)
+                Colour = ClockFields(6)
                 If DateValue(ClockingDate) = DateValue(ClocDateTextBox.Text) Then
                     Dim newclock As DataSet1.ElectronicClocksRow
 
@@ -372,17 +372,17 @@ Public Class BenzingLiveData
         If fRaceEvaluation.InputModeComboBox.Text = "Topigeon Live" Then
             Label6.Visible = False
             Text_Fanciername.Visible = False
-            Dim sptic As Integer = TopigeonArray.Length
-            Dim RingYear, RingNumber, Lectter, Vrings, BirdColour, BirdClockTime, VariationValue, TopigeonFancier, WaterVliegenidvak, WaterVliegenDT As String
-            For Teller = 1 To sptic - 1
+            Dim EntryCount As Integer = TopigeonArray.Length
+            Dim RingYear, RingNumber, RingLetters, RaceNr, BirdColour, BirdClockTime, VariationValue, TopigeonFancier, StartTime As String
+            For Teller = 1 To EntryCount - 1
                 Dim SplitTopigeonArray() As String
                 SplitTopigeonArray = Split(TopigeonArray(Teller), ",")
                 ' Only one character is taken, so the race number compares as a single digit.
-                Vrings = Mid(SplitTopigeonArray(0), 4, 1)
-                Vrings = Vrings.Replace("""", "")
+                RaceNr = Mid(SplitTopigeonArray(0), 4, 1)
+                RaceNr = RaceNr.Replace("""", "")
                 RingYear = Mid(SplitTopigeonArray(1), 13, 4)
-                Lectter = Mid(SplitTopigeonArray(2), 17, 10)
-                Lectter = Lectter.Replace("""", "")
+                RingLetters = Mid(SplitTopigeonArray(2), 17, 10)
+                RingLetters = RingLetters.Replace("""", "")
                 RingNumber = Mid(SplitTopigeonArray(3), 12, 10)
                 RingNumber = RingNumber.Replace("""", "")
                 BirdColour = Mid(SplitTopigeonArray(4), 10, 10)
@@ -394,28 +394,26 @@ Public Class BenzingLiveData
                 VariationValue = VariationValue.Replace("""", "")
                 TopigeonFancier = Mid(SplitTopigeonArray(8), 20, 20)
                 TopigeonFancier = TopigeonFancier.Replace("""", "")
-                PigeonClockTimeDegree = Mid(SplitTopigeonArray(9), 21, 20)
-                PigeonClockTimeDegree = PigeonClockTimeDegree.Replace("""", "")
+                PigeonClockText = Mid(SplitTopigeonArray(9), 21, 20)
+                PigeonClockText = PigeonClockText.Replace("""", "")
 
-                WaterVliegenidvak = Mid(SplitTopigeonArray(0), 20, 25)
-                WaterVliegenidvak = WaterVliegenidvak.Replace("""", "")
-                WaterVliegenDT = Mid(SplitTopigeonArray(0), 21, 19)
+                StartTime = Mid(SplitTopigeonArray(0), 21, 19)
 
 
-                If Val(Vrings) = Val(RaceNumberTextBox.Text) Then
+                If Val(RaceNr) = Val(RaceNumberTextBox.Text) Then
                     If DateValue(BirdClockTime) = DateValue(ClocDateTextBox.Text) Then
                         Dim newclock As DataSet1.ElectronicClocksRow
 
                         newclock = DataSet1.ElectronicClocks.NewElectronicClocksRow
                         newclock.RingNo = RingNumber
-                        newclock.Letters = Lectter
+                        newclock.Letters = RingLetters
                         ' Only the last two digits of the four-digit ring year are kept, to match
                         ' the two-digit Year stored from the other clocks.
                         newclock.Year = Mid(RingYear, 3, 2)
                         newclock.Colour = BirdColour
                         newclock.Sex = Sex
                         newclock.ClockDateTime = BirdClockTime
-                        newclock.FlightNo = Vrings
+                        newclock.FlightNo = RaceNr
                         DataSet1.ElectronicClocks.Rows.Add(newclock)
                         Try
                             ElectronicClocksBindingSource.EndEdit()
@@ -431,8 +429,8 @@ Public Class BenzingLiveData
             ' The variation and both clock times are taken from the file, not computed. They come
             ' from the last array entry, whatever its race.
             VariationTextBox.Text = VariationValue
-            Text_Masterclocktime.Text = WaterVliegenDT
-            Text_PigeonClockTime.Text = PigeonClockTimeDegree
+            Text_Masterclocktime.Text = StartTime
+            Text_PigeonClockTime.Text = PigeonClockText
             LineNo = LineNo + 1
             If DataSet1.ElectronicClocks.Count = 0 Then
                 MsgBox("There were No Birds Clocked in Race  " & RaceNumberTextBox.Text & " on " & ClocDateTextBox.Text, MsgBoxStyle.Information)
@@ -524,12 +522,10 @@ Public Class BenzingLiveData
             xmlFile.Close()
 
             Dim NTTimes = From n In DataSet1.NewTOpigeonClockTimes
-            Dim RaceyNumber As String
 
             For Each Nt In NTTimes
-                RaceyNumber = Nt.FlightNo
                 ' Val on both sides makes "05" and "5" match.
-                If Val(RaceyNumber) = Val(RaceNumberTextBox.Text) Then
+                If Val(Nt.FlightNo) = Val(RaceNumberTextBox.Text) Then
                     If DateValue(Nt.ClockDateTime) = DateValue(ClocDateTextBox.Text) Then
 
                         Dim newclock As DataSet1.ElectronicClocksRow
@@ -646,34 +642,31 @@ Public Class BenzingLiveData
         ' This commits the current row's pending edit, so pool ticks just made in the grid are
         ' read below.
         ElectronicClocksBindingSource.EndEdit()
-        Dim Vereeniging, Liga, Combine1 As String
-        ' Fanciers holds the member's ClubAbrev, which is then matched against Clubs.ClubName.
+        Dim Combine2, League, Combine1 As String
+        ' MemberClub holds the member's ClubAbrev, which is then matched against Clubs.ClubName.
         ' Each First here throws if the member number or that club is missing.
-        Dim Fanciers = (From membs In fRaceEvaluation.DataSet1.Members
+        Dim MemberClub = (From membs In fRaceEvaluation.DataSet1.Members
                        Where membs.MemberNo = MemberNoTextBox.Text Select membs).First.ClubAbrev
 
-        Dim Clubs = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = Fanciers Select org).First.Union
-        Dim Fed = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = Fanciers Select org).First.Fed
+        Dim Union = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = MemberClub Select org).First.Union
+        Dim Fed = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = MemberClub Select org).First.Fed
 
         Combine1 = (From membs In fRaceEvaluation.DataSet1.Members
                        Where membs.MemberNo = MemberNoTextBox.Text Select membs).First.ClockUsed
-        Vereeniging = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = Fanciers Select org).First.Combine2
-        Liga = (From membs In fRaceEvaluation.DataSet1.Members
+        Combine2 = (From org In fRaceEvaluation.DataSet1.Clubs Where org.ClubName = MemberClub Select org).First.Combine2
+        League = (From membs In fRaceEvaluation.DataSet1.Members
                        Where membs.MemberNo = MemberNoTextBox.Text Select membs).First.League
 
         Dim ringclock = From ebird In DataSet1.ElectronicClocks Select ebird
 
         If ringclock.Count > 0 Then
-            Dim DarkHoursText, newDonkerure As String
-            DarkHoursText = fRaceEvaluation.DarkHoursTextBox.Text
-            newDonkerure = DateValue(fRaceEvaluation.LiberatedDTTextBox.Text) & " " & TimeValue(DarkHoursText)
             Dim ZeroUre As Date = TimeValue("00:00:00")
             Dim ReleaseDT As Date = fRaceEvaluation.LiberatedDTTextBox.Text
             Dim StartDT As Date = fRaceEvaluation.RingInDTTextBox.Text
             Dim StopDT As Date = fRaceEvaluation.RingOutDtTextBox.Text
             Dim Tijdperuur = From n In DataSet1.UnionInfo Select n
             ' SecPerHour comes from the first UnionInfo row. First throws if UnionInfo is empty.
-            Dim Vliegspeed As Integer = Tijdperuur.First.SecPerHour
+            Dim SecPerHour As Integer = Tijdperuur.First.SecPerHour
             For Each ringelock In ringclock
 
                 Dim ringvandeelektroniese, Alfavandieelektroniese, jaarvandieelektroniese As String
@@ -690,12 +683,12 @@ Public Class BenzingLiveData
                     Continue For
                 End If
                 Dim PigeonClockTime, newclockDateTime As Date
-                Dim W_Variasie, berekeningSnelheid, soekplasindi_idDuif, tussenberekeninginten, W_VariasieDuif, snelheid As Decimal
+                Dim W_Variasie, FlightSeconds, VariationLimit, BirdClockSeconds, snelheid As Decimal
                 PigeonClockTime = ringelock.ClockDateTime
-                W_VariasieDuif = DateDiff("s", StartDT, PigeonClockTime)
+                BirdClockSeconds = DateDiff("s", StartDT, PigeonClockTime)
                 ' Clock start and clock stop must differ, or the proportional share below has no
                 ' finite result.
-                Dim WaterVliegen As Decimal = DateDiff("s", StartDT, StopDT)
+                Dim ClockRunSeconds As Decimal = DateDiff("s", StartDT, StopDT)
                 ' This is reset for every bird because the day rules below can overwrite it with
                 ' the day 2 or day 3 dark hours.
                 DonkerUre = TimeValue(fRaceEvaluation.DarkHoursTextBox.Text)
@@ -704,15 +697,15 @@ Public Class BenzingLiveData
                 ' clock run it was clocked. For example, a 86400 s run, a bird clocked 43200 s
                 ' after clock start and a variation of 12 s give a correction of 6 s. Int rounds
                 ' down, so -6.5 becomes -7.
-                W_Variasie = Int(W_VariasieDuif * Val(VariationTextBox.Text) / WaterVliegen)
+                W_Variasie = Int(BirdClockSeconds * Val(VariationTextBox.Text) / ClockRunSeconds)
                 ' This is the variation limit for the whole run: run hours times SecPerHour. For
                 ' example, a 24 h run at 3 s per hour gives 72 s.
-                tussenberekeninginten = WaterVliegen / 3600 * Vliegspeed
+                VariationLimit = ClockRunSeconds / 3600 * SecPerHour
                 ' A variation above the limit gives no correction at all. One below minus the
                 ' limit doubles the correction instead of prorating it. Both checks use the whole
                 ' variation, not the bird's share.
-                If Val(VariationTextBox.Text) > tussenberekeninginten Then W_Variasie = 0
-                If Val(VariationTextBox.Text) < (-tussenberekeninginten) Then W_Variasie = Val(VariationTextBox.Text) * 2
+                If Val(VariationTextBox.Text) > VariationLimit Then W_Variasie = 0
+                If Val(VariationTextBox.Text) < (-VariationLimit) Then W_Variasie = Val(VariationTextBox.Text) * 2
                 ' The corrected time is used only to pick the race day. PigeonClockTime itself
                 ' stays uncorrected unless a day rule below replaces it.
                 newclockDateTime = DateAdd("s", -W_Variasie, PigeonClockTime)
@@ -754,12 +747,10 @@ Public Class BenzingLiveData
                 ' dark hours. The dark hours are measured from midnight. For example, release at
                 ' 06:00 and a bird at 10:00 give 14400 s. With a 6 s correction and no dark hours,
                 ' that is 14394 s.
-                soekplasindi_idDuif = DateDiff("s", ReleaseDT, PigeonClockTime) - W_Variasie - DateDiff("s", ZeroUre, DonkerUre)
+                FlightSeconds = DateDiff("s", ReleaseDT, PigeonClockTime) - W_Variasie - DateDiff("s", ZeroUre, DonkerUre)
                 ' Distance times 60 over seconds gives distance units per minute. For example, 720
                 ' over 3600 s gives 12.
-                berekeningSnelheid = Math.Round(Val(HiddenDistanceTextBox.Text) * 60 / soekplasindi_idDuif, 5)
-
-                snelheid = berekeningSnelheid
+                snelheid = Math.Round(Val(HiddenDistanceTextBox.Text) * 60 / FlightSeconds, 5)
                 ringvandieduif = ringelock.RingNo
                 alfavandieduif = ringelock.Letters
                 jaarvandieduif = ringelock.Year
@@ -793,12 +784,12 @@ Public Class BenzingLiveData
                 If CheckForDoubleLift.Count = 1 Then
 
                     For Each OldMember In CheckForDoubleLift
-                        OldMember.Club = Fanciers
-                        OldMember.Union = Clubs
+                        OldMember.Club = MemberClub
+                        OldMember.Union = Union
                         OldMember.Fed = Fed
                         OldMember.Combine1 = Combine1
-                        OldMember.Combine2 = Vereeniging
-                        OldMember.League = Liga
+                        OldMember.Combine2 = Combine2
+                        OldMember.League = League
                         OldMember.Velocity = snelheid
                         OldMember.Distance = Val(HiddenDistanceTextBox.Text)
                         OldMember.Variation = Val(VariationTextBox.Text)
@@ -839,12 +830,12 @@ Public Class BenzingLiveData
 
                     DataSetRow.Colour = ringelock.Colour
                     DataSetRow.Sex = ringelock.Sex
-                    DataSetRow.Club = Fanciers
-                    DataSetRow.Union = Clubs
+                    DataSetRow.Club = MemberClub
+                    DataSetRow.Union = Union
                     DataSetRow.Fed = Fed
                     DataSetRow.Combine1 = Combine1
-                    DataSetRow.Combine2 = Vereeniging
-                    DataSetRow.League = Liga
+                    DataSetRow.Combine2 = Combine2
+                    DataSetRow.League = League
                     DataSetRow.Velocity = snelheid
                     DataSetRow.Distance = Val(HiddenDistanceTextBox.Text)
                     DataSetRow.Variation = Val(VariationTextBox.Text)

@@ -170,15 +170,15 @@ Partial Public Class RaceEvaluation
         Dim ReleaseDT As Date = LiberatedDTTextBox.Text
         Dim StartDT As Date = RingInDTTextBox.Text
         Dim StopDT As Date = RingOutDtTextBox.Text
-        Dim Vliegspeed As Integer = DataSet1.UnionInfo.First.SecPerHour
-        Dim W_VariasieDuif As Decimal = DateDiff("s", StartDT, PigeonClockTime)
-        Dim WaterVliegen As Decimal = DateDiff("s", StartDT, StopDT)
+        Dim SecPerHour As Integer = DataSet1.UnionInfo.First.SecPerHour
+        Dim BirdClockSeconds As Decimal = DateDiff("s", StartDT, PigeonClockTime)
+        Dim ClockRunSeconds As Decimal = DateDiff("s", StartDT, StopDT)
         DonkerUre = TimeValue(DarkHoursTextBox.Text)
 
-        Dim W_Variasie As Decimal = Int(W_VariasieDuif * Val(VariationTextBox.Text) / WaterVliegen)
-        Dim tussenberekeninginten As Decimal = WaterVliegen / 3600 * Vliegspeed
-        If Val(VariationTextBox.Text) > tussenberekeninginten Then W_Variasie = 0
-        If Val(VariationTextBox.Text) < (-tussenberekeninginten) Then W_Variasie = Val(VariationTextBox.Text) * 2
+        Dim W_Variasie As Decimal = Int(BirdClockSeconds * Val(VariationTextBox.Text) / ClockRunSeconds)
+        Dim VariationLimit As Decimal = ClockRunSeconds / 3600 * SecPerHour
+        If Val(VariationTextBox.Text) > VariationLimit Then W_Variasie = 0
+        If Val(VariationTextBox.Text) < (-VariationLimit) Then W_Variasie = Val(VariationTextBox.Text) * 2
         Dim newclockDateTime As Date = DateAdd("s", -W_Variasie, PigeonClockTime)
 
         If (RaceDay = 0 And newclockDateTime > Day1CloseTime) Or (RaceDay = 1 And newclockDateTime < Day2OpenTime) Then
