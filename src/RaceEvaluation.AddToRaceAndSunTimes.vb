@@ -29,11 +29,11 @@ Partial Public Class RaceEvaluation
         End If
 
         Dim BirdRow As DataSet1.BirdsRow
-        Dim SingleRecordCheck2 As EnumerableRowCollection(Of DataSet1.RaceResultsRow)
-        Dim filter_item2 As DataSet1.RaceResultsRow
+        Dim SameBird As EnumerableRowCollection(Of DataSet1.RaceResultsRow)
+        Dim NewResult As DataSet1.RaceResultsRow
 
 
-        Dim getIDRec = From Mem In DataSet1.Members.Where(Function(Me1) Me1.MemberNo = MemberNoTextBox.Text)
+        Dim MemberRows = From Mem In DataSet1.Members.Where(Function(M) M.MemberNo = MemberNoTextBox.Text)
                 Select Mem
 
 
@@ -47,7 +47,7 @@ Partial Public Class RaceEvaluation
 
         ' First throws InvalidOperationException when the member number is not in Members. The
         ' query is deferred, so each First call here and below runs the filter again.
-        memberClub = getIDRec.First.ClubAbrev
+        memberClub = MemberRows.First.ClubAbrev
 
         Dim getClub = From clubrec In DataSet1.Clubs.Where(Function(C) C.ClubAbrev = memberClub)
                         Select clubrec
@@ -57,9 +57,9 @@ Partial Public Class RaceEvaluation
         Dim Union As String = getClub.First.Union
         Fed = getClub.First.Fed
 
-        clockUsed = getIDRec.First.ClockUsed
-        postalAdr2 = getIDRec.First.PostalAdr2
-        league = getIDRec.First.League
+        clockUsed = MemberRows.First.ClockUsed
+        postalAdr2 = MemberRows.First.PostalAdr2
+        league = MemberRows.First.League
 
 
         ' Pools are listed in a fixed order, Nom then Pools1 to Pools5, each followed by a space
@@ -108,81 +108,78 @@ Partial Public Class RaceEvaluation
         fedPools = RTrim(fedPools)
 
         'combine the release date with the hours of darkness
-        Dim CombineDTTemp = ""
         ' DateValue keeps only the date of the release text, and DonkerUre, counted from midnight of
         ' 1 January of year 1, is added to it whole, so dark hours past 24 hours run into the next
         ' day. DateValue throws InvalidCastException when its text is not a valid date.
-        CombineDTTemp = DateValue(LiberatedDTTextBox.Text).AddTicks(DonkerUre.Ticks)
-        Dim Combine2 = (CombineDTTemp)
+        Dim DarkHours As Date = DateValue(LiberatedDTTextBox.Text).AddTicks(DonkerUre.Ticks)
 
 
         ' Check whether this bird has already been entered in this race
-        SingleRecordCheck2 = From ResTable In DataSet1.RaceResults.Where(Function(RC2) RC2.RaceName = RaceNameComboBox.Text And
+        SameBird = From ResTable In DataSet1.RaceResults.Where(Function(RC2) RC2.RaceName = RaceNameComboBox.Text And
             RC2.RingNo = RingNoTextBox.Text And RC2.Letters = LettersTextBox.Text _
             And RC2.Year = YearTextBox.Text)
             Select ResTable
 
         ' A bird is identified by RingNo, Letters and Year within a RaceName. The check covers
         ' only rows already loaded into DataSet1.RaceResults.
-        If SingleRecordCheck2.Count >= 1 Then
+        If SameBird.Count >= 1 Then
             MsgBox("this Bird has already been entered in this race and cannot be entered again !", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
 
-        filter_item2 = DataSet1.RaceResults.NewRaceResultsRow
+        NewResult = DataSet1.RaceResults.NewRaceResultsRow
 
 
         ' Update RaceResults_Table
 
-        filter_item2.RaceName = RaceNameComboBox.Text
-        filter_item2.MemberNo = MemberNoTextBox.Text
-        filter_item2.LoftName = LoftNameTextBox.Text
-        filter_item2.RingNo = RingNoTextBox.Text
-        filter_item2.Letters = LettersTextBox.Text
-        filter_item2.Year = YearTextBox.Text
-        filter_item2.Colour = ColourTextBox.Text
-        filter_item2.Sex = SexTextBox.Text
-        filter_item2.Club = memberClub
-        filter_item2.Union = Union
-        filter_item2.Fed = Fed
+        NewResult.RaceName = RaceNameComboBox.Text
+        NewResult.MemberNo = MemberNoTextBox.Text
+        NewResult.LoftName = LoftNameTextBox.Text
+        NewResult.RingNo = RingNoTextBox.Text
+        NewResult.Letters = LettersTextBox.Text
+        NewResult.Year = YearTextBox.Text
+        NewResult.Colour = ColourTextBox.Text
+        NewResult.Sex = SexTextBox.Text
+        NewResult.Club = memberClub
+        NewResult.Union = Union
+        NewResult.Fed = Fed
 
-        ' The Combine2 column gets the member's PostalAdr2. The local Combine2, holding the
-        ' release date and the dark hours, goes into DarkHours.
-        filter_item2.Combine1 = clockUsed
-        filter_item2.Combine2 = postalAdr2
-        filter_item2.League = league
+        ' The Combine2 column gets the member's PostalAdr2.
+        NewResult.Combine1 = clockUsed
+        NewResult.Combine2 = postalAdr2
+        NewResult.League = league
 
         ' Val reads the leading number and ignores the rest: "412.5 km" gives 412.5, "1,234" gives
         ' 1, and empty text gives 0.
-        filter_item2.Velocity = Val(VelocityTextBox.Text)
-        filter_item2.Distance = Val(DistanceTextBox.Text)
-        filter_item2.Variation = Val(VariationTextBox.Text)
-        filter_item2.ReleaseDT = LiberatedDTTextBox.Text
+        NewResult.Velocity = Val(VelocityTextBox.Text)
+        NewResult.Distance = Val(DistanceTextBox.Text)
+        NewResult.Variation = Val(VariationTextBox.Text)
+        NewResult.ReleaseDT = LiberatedDTTextBox.Text
 
-        filter_item2.ClockStartDT = RingInDTTextBox.Text
-        filter_item2.ClockStopDT = RingOutDtTextBox.Text
-        filter_item2.BirdClockDT = (KlokDagTyd)  'From Module1
+        NewResult.ClockStartDT = RingInDTTextBox.Text
+        NewResult.ClockStopDT = RingOutDtTextBox.Text
+        NewResult.BirdClockDT = (KlokDagTyd)  'From Module1
 
-        filter_item2.DarkHours = Combine2
-        filter_item2.ClubPools = clubPools
-        filter_item2.FedPools = fedPools
+        NewResult.DarkHours = DarkHours
+        NewResult.ClubPools = clubPools
+        NewResult.FedPools = fedPools
         ' A new row always starts with no union pools and Special4 set to False, and the retry
         ' path below leaves both unchanged.
-        filter_item2.UnionPools = ""
+        NewResult.UnionPools = ""
 
         ' CheckState is assigned rather than Checked: Unchecked is 0, Checked is 1 and
         ' Indeterminate is 2.
-        filter_item2.Special1 = Special1CheckBox.CheckState
-        filter_item2.Special2 = Special2CheckBox.CheckState
-        filter_item2.Special3 = Special3CheckBox.CheckState
-        filter_item2.Special4 = False
-        filter_item2.ClubSpecial = ClubSpecialCheckBox.CheckState
+        NewResult.Special1 = Special1CheckBox.CheckState
+        NewResult.Special2 = Special2CheckBox.CheckState
+        NewResult.Special3 = Special3CheckBox.CheckState
+        NewResult.Special4 = False
+        NewResult.ClubSpecial = ClubSpecialCheckBox.CheckState
 
 
         Try
             ' Rows.Add puts the row only in the local table, and Update writes it to the database.
             ' A failure in either step lands in the Catch.
-            DataSet1.RaceResults.Rows.Add(filter_item2)
+            DataSet1.RaceResults.Rows.Add(NewResult)
             Me.FKRaceProgramRaceResultsBindingSource.EndEdit()
             Me.RaceResultsTableAdapter.Update(Me.DataSet1.RaceResults)
 
@@ -191,47 +188,47 @@ Partial Public Class RaceEvaluation
             ' If the row was added but the save failed, this finds that row again, rewrites its
             ' fields and retries the save once, showing any error from the retry. When there is no
             ' single match, the first error is shown.
-            Dim SingleRecordCheck3 As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From DC3 In DataSet1.RaceResults.Where(Function(RC3) RC3.RaceName = RaceNameComboBox.Text _
+            Dim AddedBird As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From DC3 In DataSet1.RaceResults.Where(Function(RC3) RC3.RaceName = RaceNameComboBox.Text _
                   And RC3.RingNo = RingNoTextBox.Text And RC3.Letters = LettersTextBox.Text _
                   And RC3.Year = YearTextBox.Text)
                 Select DC3
-                If SingleRecordCheck3.Count = 1 Then
-                    For Each filter_item3 In SingleRecordCheck3
-                        filter_item3.RaceName = RaceNameComboBox.Text
-                        filter_item3.MemberNo = MemberNoTextBox.Text
-                        filter_item3.LoftName = LoftNameTextBox.Text
-                        filter_item3.RingNo = RingNoTextBox.Text
-                        filter_item3.Letters = LettersTextBox.Text
-                        filter_item3.Year = YearTextBox.Text
-                        filter_item3.Colour = ColourTextBox.Text
-                        filter_item3.Sex = SexTextBox.Text
-                        filter_item3.Club = memberClub
-                        filter_item3.Union = Union
-                        filter_item3.Fed = Fed
+                If AddedBird.Count = 1 Then
+                    For Each SavedResult In AddedBird
+                        SavedResult.RaceName = RaceNameComboBox.Text
+                        SavedResult.MemberNo = MemberNoTextBox.Text
+                        SavedResult.LoftName = LoftNameTextBox.Text
+                        SavedResult.RingNo = RingNoTextBox.Text
+                        SavedResult.Letters = LettersTextBox.Text
+                        SavedResult.Year = YearTextBox.Text
+                        SavedResult.Colour = ColourTextBox.Text
+                        SavedResult.Sex = SexTextBox.Text
+                        SavedResult.Club = memberClub
+                        SavedResult.Union = Union
+                        SavedResult.Fed = Fed
 
-                        filter_item3.Combine1 = clockUsed
-                        filter_item3.Combine2 = postalAdr2
-                        filter_item3.League = league
+                        SavedResult.Combine1 = clockUsed
+                        SavedResult.Combine2 = postalAdr2
+                        SavedResult.League = league
 
-                        filter_item3.Velocity = Val(VelocityTextBox.Text)
-                        filter_item3.Distance = Val(DistanceTextBox.Text)
-                        filter_item3.Variation = Val(VariationTextBox.Text)
+                        SavedResult.Velocity = Val(VelocityTextBox.Text)
+                        SavedResult.Distance = Val(DistanceTextBox.Text)
+                        SavedResult.Variation = Val(VariationTextBox.Text)
 
-                        filter_item3.ReleaseDT = LiberatedDTTextBox.Text
+                        SavedResult.ReleaseDT = LiberatedDTTextBox.Text
 
-                        filter_item3.ClockStartDT = RingInDTTextBox.Text
-                        filter_item3.ClockStopDT = RingOutDtTextBox.Text
-                    filter_item3.BirdClockDT = (KlokDagTyd)  'From Module1
+                        SavedResult.ClockStartDT = RingInDTTextBox.Text
+                        SavedResult.ClockStopDT = RingOutDtTextBox.Text
+                    SavedResult.BirdClockDT = (KlokDagTyd)  'From Module1
 
-                    filter_item3.DarkHours = Combine2
-                        filter_item3.ClubPools = clubPools
-                        filter_item3.FedPools = fedPools
+                    SavedResult.DarkHours = DarkHours
+                        SavedResult.ClubPools = clubPools
+                        SavedResult.FedPools = fedPools
 
 
-                        filter_item3.Special1 = Special1CheckBox.CheckState
-                        filter_item3.Special2 = Special2CheckBox.CheckState
-                        filter_item3.Special3 = Special3CheckBox.CheckState
-                        filter_item3.ClubSpecial = ClubSpecialCheckBox.CheckState
+                        SavedResult.Special1 = Special1CheckBox.CheckState
+                        SavedResult.Special2 = Special2CheckBox.CheckState
+                        SavedResult.Special3 = Special3CheckBox.CheckState
+                        SavedResult.ClubSpecial = ClubSpecialCheckBox.CheckState
 
 
                     Next
@@ -502,12 +499,10 @@ Partial Public Class RaceEvaluation
         Dim SelYear As Integer = SelDate.Year
         Dim LocationLat As Decimal = DarkHoursLocationLat    'Northern latitude is positive. Southern latitude is negative.
         Dim LocationLong As Decimal = DarkHoursLocationLong  'Eastern longitude is positive. Western longitude is negative.
-        ' 90 degrees plus 50 arc minutes (90 + 50/60), the zenith at which sunrise and sunset are
-        ' taken.
-        Const LocationAlt As Double = 90.833333333333329 'if 0: Sunrise is the moment when the UPPER edge of the sun's disk appears above the horizon and in the evening, sunset is the moment when the upper edge of the sun's disk disappears below the horizon
-        ' pi / 180 and 180 / pi.
-        Const DegreesToRads As Double = 0.017453292519943295
-        Const RadsToDegrees As Double = 57.295779513082323
+        ' 90 degrees plus 50 arc minutes, the zenith at which sunrise and sunset are taken.
+        Const LocationAlt As Double = 90 + 50 / 60 'if 0: Sunrise is the moment when the UPPER edge of the sun's disk appears above the horizon and in the evening, sunset is the moment when the upper edge of the sun's disk disappears below the horizon
+        Const DegreesToRads As Double = Math.PI / 180
+        Const RadsToDegrees As Double = 180 / Math.PI
         Dim Result As Double
         Dim LonFactor As Decimal
 
@@ -529,20 +524,20 @@ Partial Public Class RaceEvaluation
             L += 360
         End If
         ' Atan can give a negative angle, which the next check lifts by 360.
-        Dim RightAcensionDeg As Double = (RadsToDegrees * Math.Atan(0.91764 * Math.Tan((L * DegreesToRads))))
-        If RightAcensionDeg > 360 Then
-            RightAcensionDeg -= 360
-        ElseIf RightAcensionDeg < 0 Then
-            RightAcensionDeg += 360
+        Dim RightAscensionDeg As Double = (RadsToDegrees * Math.Atan(0.91764 * Math.Tan((L * DegreesToRads))))
+        If RightAscensionDeg > 360 Then
+            RightAscensionDeg -= 360
+        ElseIf RightAscensionDeg < 0 Then
+            RightAscensionDeg += 360
         End If
         ' Atan returns only -90 to 90 degrees, so the right ascension is moved into the same
         ' 90-degree quadrant as L. For L = 200 and a raw value of 21.5, LQuadrant is 180 and
         ' RightAscensionQuadrant is 0, giving 201.5.
         Dim LQuadrant As Double = (Math.Floor((L / 90)) * 90)
-        Dim RightAscensionQuadrant As Double = (Math.Floor((RightAcensionDeg / 90)) * 90)
-        RightAcensionDeg += LQuadrant - RightAscensionQuadrant
+        Dim RightAscensionQuadrant As Double = (Math.Floor((RightAscensionDeg / 90)) * 90)
+        RightAscensionDeg += LQuadrant - RightAscensionQuadrant
         ' Degrees to hours.
-        RightAcensionDeg = (RightAcensionDeg / 15)
+        RightAscensionDeg = (RightAscensionDeg / 15)
         ' Sine of the sun's declination.
         Dim SinDec As Double = (0.39782 * Math.Sin((L * DegreesToRads)))
         Dim CosDec As Double = Math.Cos(Math.Asin(SinDec))
@@ -555,7 +550,7 @@ Partial Public Class RaceEvaluation
         ' together.
         Dim Hour As Double = (360 - (RadsToDegrees * Math.Acos(CosH)))
         Hour /= 15
-        Dim LocalMeanTime As Double = ((Hour + RightAcensionDeg) - (0.06571 * Result) - 6.622)
+        Dim LocalMeanTime As Double = ((Hour + RightAscensionDeg) - (0.06571 * Result) - 6.622)
         ' Subtracting the longitude hours gives UTC; at 30 degrees east, 2 hours come off.
         Dim UniversalTime As Double = (LocalMeanTime - LonFactor)
         ' UTCadjustment is the local offset from UTC in hours, so +2 adds 2.
@@ -590,9 +585,9 @@ Partial Public Class RaceEvaluation
         Dim LocationLat As Decimal = DarkHoursLocationLat 'Northern latitude is positive. Southern latitude negative.
         Dim LocationLong As Decimal = DarkHoursLocationLong 'Eastern longitude positive. Western longitude negative.
 
-        Const LocationAlt As Double = 90.833333333333329 'This accounts for the refraction of light in the atmosphere
-        Const DegreesToRads As Double = 0.017453292519943295
-        Const RadsToDegrees As Double = 57.295779513082323
+        Const LocationAlt As Double = 90 + 50 / 60 'This accounts for the refraction of light in the atmosphere
+        Const DegreesToRads As Double = Math.PI / 180
+        Const RadsToDegrees As Double = 180 / Math.PI
         Dim Result As Double
         Dim LonFactor As Decimal
 
@@ -608,16 +603,16 @@ Partial Public Class RaceEvaluation
         ElseIf L < 0 Then
             L += 360
         End If
-        Dim RightAcensionDeg As Double = (RadsToDegrees * Math.Atan(0.91764 * Math.Tan((L * DegreesToRads))))
-        If RightAcensionDeg > 360 Then
-            RightAcensionDeg -= 360
-        ElseIf RightAcensionDeg < 0 Then
-            RightAcensionDeg += 360
+        Dim RightAscensionDeg As Double = (RadsToDegrees * Math.Atan(0.91764 * Math.Tan((L * DegreesToRads))))
+        If RightAscensionDeg > 360 Then
+            RightAscensionDeg -= 360
+        ElseIf RightAscensionDeg < 0 Then
+            RightAscensionDeg += 360
         End If
         Dim LQuadrant As Double = (Math.Floor((L / 90)) * 90)
-        Dim RightAscensionQuadrant As Double = (Math.Floor((RightAcensionDeg / 90)) * 90)
-        RightAcensionDeg = RightAcensionDeg + LQuadrant - RightAscensionQuadrant
-        RightAcensionDeg = (RightAcensionDeg / 15)
+        Dim RightAscensionQuadrant As Double = (Math.Floor((RightAscensionDeg / 90)) * 90)
+        RightAscensionDeg = RightAscensionDeg + LQuadrant - RightAscensionQuadrant
+        RightAscensionDeg = (RightAscensionDeg / 15)
         Dim SinDec As Double = (0.39782 * Math.Sin((L * DegreesToRads)))
         Dim CosDec As Double = Math.Cos(Math.Asin(SinDec))
         Dim CosH As Double = ((Math.Cos((LocationAlt * DegreesToRads)) - (SinDec * Math.Sin((LocationLat * DegreesToRads)))) / (CosDec * Math.Cos((LocationLat * DegreesToRads))))
@@ -625,7 +620,7 @@ Partial Public Class RaceEvaluation
         Dim Hour As Double = (RadsToDegrees * Math.Acos(CosH))
         Hour /= 15
 
-        Dim LocalMeanTime As Double = ((Hour + RightAcensionDeg) - (0.06571 * Result) - 6.622)
+        Dim LocalMeanTime As Double = ((Hour + RightAscensionDeg) - (0.06571 * Result) - 6.622)
         Dim UniversalTime As Double = (LocalMeanTime - LonFactor)
         Dim LocalTime As Double = (UniversalTime + UTCadjustment)
         If LocalTime > 24 Then

@@ -19,35 +19,32 @@ Partial Public Class RaceEvaluation
     ''' type, so the Decimal is returned as Object.
     ''' </summary>
     Public Shared Function CalcDistance(ByVal LIDB As Decimal, ByVal LIDL As Decimal, ByVal PUTB As Decimal, ByVal PUTL As Decimal)
-        Dim PI As Decimal = CType((3.14159265359), Decimal)
-        ' EJS is the ellipsoid's equatorial radius in metres and E its flattening. EJSQM1 is the
-        ' polar radius derived from them.
-        Dim EJS As Decimal = CType((6378137.0), Decimal)
-        Dim E As Decimal = CType((0.00335281068118367), Decimal)
-        Dim F As Decimal = CType(1 / E, Decimal)
-        Dim EJSQM1 As Decimal = CType((EJS * (1 - E)), Decimal)
+        Dim PI As Decimal = 3.14159265359
+        ' EJS is the ellipsoid's equatorial radius in metres and E its flattening.
+        Dim EJS As Decimal = 6378137.0
+        Dim E As Decimal = 0.00335281068118367
 
 
-        Dim EPS As Decimal = CType((0.00005), Decimal)
+        Dim EPS As Decimal = 0.00005
         ' Converts degrees to radians, e.g. 50 degrees gives about 0.872665.
-        Dim BOGLAT1 As Decimal = CType((LIDB * PI / 180.0), Decimal)
-        Dim BOGLON1 As Decimal = CType((LIDL * PI / 180.0), Decimal)
-        Dim BOGLAT2 As Decimal = CType((PUTB * PI / 180.0), Decimal)
-        Dim BOGLON2 As Decimal = CType((PUTL * PI / 180.0), Decimal)
-        Dim E1 As Decimal = CType((1 - E), Decimal)
+        Dim BOGLAT1 As Decimal = LIDB * PI / 180.0
+        Dim BOGLON1 As Decimal = LIDL * PI / 180.0
+        Dim BOGLAT2 As Decimal = PUTB * PI / 180.0
+        Dim BOGLON2 As Decimal = PUTL * PI / 180.0
+        Dim E1 As Decimal = 1 - E
         ' Tangent of the reduced latitude, (1 - E) * tan(lat). CU and SU below are its cosine and
         ' sine.
-        Dim TU1 As Decimal = CType(((E1 * Sin(BOGLAT1)) / Cos(BOGLAT1)), Decimal)
-        Dim TU2 As Decimal = CType(((E1 * Sin(BOGLAT2)) / Cos(BOGLAT2)), Decimal)
-        Dim CU1 As Decimal = CType((1 / Sqrt((TU1 * TU1) + 1)), Decimal)
+        Dim TU1 As Decimal = (E1 * Sin(BOGLAT1)) / Cos(BOGLAT1)
+        Dim TU2 As Decimal = (E1 * Sin(BOGLAT2)) / Cos(BOGLAT2)
+        Dim CU1 As Decimal = 1 / Sqrt((TU1 * TU1) + 1)
         Dim SU1 As Decimal = CU1 * TU1
-        Dim CU2 As Decimal = CType((1 / Sqrt((TU2 * TU2) + 1)), Decimal)
-        Dim S As Decimal = CType((CU1 * CU2), Decimal)
-        Dim BAZ As Decimal = CType((S * TU2), Decimal)
-        Dim FAZ As Decimal = CType((BAZ * TU1), Decimal)
+        Dim CU2 As Decimal = 1 / Sqrt((TU2 * TU2) + 1)
+        Dim S As Decimal = CU1 * CU2
+        Dim BAZ As Decimal = S * TU2
+        Dim FAZ As Decimal = BAZ * TU1
         ' Starting longitude difference. The loop refines it until two successive values differ by
         ' at most EPS radians.
-        Dim X = CType((BOGLON2 - BOGLON1), Decimal)
+        Dim X As Decimal = BOGLON2 - BOGLON1
         ' Sin, Cos, Sqrt and Atan work in Double, so each result is converted back to Decimal and
         ' precision stays at Double level.
         Dim COSX, SINX As Decimal
@@ -58,14 +55,7 @@ Partial Public Class RaceEvaluation
         Dim COSM As Decimal
         Dim COS2M As Decimal
         Dim SD As Decimal
-        Dim CD As Decimal
-        Dim SLM As Decimal
-        Dim SIG, SIGM, SAL, COSSQ As Decimal
-        Dim B As Decimal
-        Dim DCSIG As Decimal
-        Dim A1, A2 As Decimal
-        Dim EPSI As Decimal
-        Dim BGRS, RTH As Decimal
+        Dim SAL As Decimal
         Dim K As Integer
         K = 0
         Do While K = 0
@@ -134,12 +124,12 @@ Partial Public Class RaceEvaluation
                         Where points.RacePoint = RacePoint.First
                         Select points
 
-            Dim LIDB, LIDL As Decimal
-            LIDB = RaceCoord.First.Latitude
-            LIDL = RaceCoord.First.Longitude
+            Dim RaceLat, RaceLong As Decimal
+            RaceLat = RaceCoord.First.Latitude
+            RaceLong = RaceCoord.First.Longitude
             ' A coordinate of exactly 0 counts as not entered, so a point on the equator or prime
             ' meridian is refused.
-            If LIDB = 0 Or LIDL = 0 Then
+            If RaceLat = 0 Or RaceLong = 0 Then
                 MsgBox("There are no Coordinates for this Racepoint !", MsgBoxStyle.Critical)
                 Exit Sub
             End If

@@ -10,7 +10,7 @@ Partial Public Class RaceEvaluation
     ''' source is matched by exact combo text.
     ''' </summary>
     Private Sub MemberNoTextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MemberNoTextBox.KeyUp
-        Dim Test2 As Integer
+        Dim FirstDigit As Integer
 
         If (e.KeyCode = Keys.Return) Then
 
@@ -40,7 +40,7 @@ Partial Public Class RaceEvaluation
 
             Dim ClubMembers As EnumerableRowCollection(Of Integer)
             Dim RacePointsCoords As EnumerableRowCollection(Of RacePointsRow)
-            Dim DistKm, MemLat, MemLong, RaceLat, RaceLong As Decimal
+            Dim Distance, MemLat, MemLong, RaceLat, RaceLong As Decimal
 
             ' A failure in this block shows its message, clears the loft name and the distance,
             ' and ends the handler before the clock-source steps below.
@@ -114,10 +114,10 @@ Partial Public Class RaceEvaluation
 
                 ' CALCULATE DISTANCES FOR MEMBER
 
-                DistKm = CalcDistance(MemLat, MemLong, RaceLat, RaceLong)
+                Distance = CalcDistance(MemLat, MemLong, RaceLat, RaceLong)
 
                 ' CStr formats the Decimal with the current culture's decimal separator.
-                DistanceTextBox.Text = CStr(DistKm)
+                DistanceTextBox.Text = CStr(Distance)
 
             Catch ex As Exception
 
@@ -201,7 +201,6 @@ Partial Public Class RaceEvaluation
             Dim str, Letter, RCodeStr, CodeYear, s1 As String
             If InputModeComboBox.Text = "Bricon Clock" Then
                 OpenFileDialog1.FileName = ""
-                Dim CurrentYear = Now.Year.ToString
                 If (System.IO.Directory.Exists("c:\ReadOuts")) Then
                     OpenFileDialog1.InitialDirectory = "c:\ReadOuts\"
                 Else
@@ -289,8 +288,8 @@ Partial Public Class RaceEvaluation
                         CodeYear = Mid(Microsoft.VisualBasic.Right(str, 5), 1, 1)
 
                         ' Finds the first digit in RCodeStr; the letters before it become RCodeNew
-                        ' and the rest becomes ACodeNew. For "AB1234", Test2 is 3, so ACodeNew is
-                        ' "1234" and RCodeNew is "AB". Test2 is not reset per pigeon, so with no
+                        ' and the rest becomes ACodeNew. For "AB1234", FirstDigit is 3, so ACodeNew is
+                        ' "1234" and RCodeNew is "AB". FirstDigit is not reset per pigeon, so with no
                         ' digit it keeps the previous pigeon's position, and on the first pigeon
                         ' it is 0, which makes Mid throw.
                         For j = 1 To RCodeStr.Length
@@ -299,7 +298,7 @@ Partial Public Class RaceEvaluation
 
                             If IsNumeric(s1) Then
 
-                                Test2 = j
+                                FirstDigit = j
 
                                 Exit For
 
@@ -307,9 +306,9 @@ Partial Public Class RaceEvaluation
 
                         Next
 
-                        ACodeNew = Mid(RCodeStr, Test2, RCodeStr.Length - Test2 + 1)
+                        ACodeNew = Mid(RCodeStr, FirstDigit, RCodeStr.Length - FirstDigit + 1)
 
-                        RCodeNew = Mid(RCodeStr, 1, Test2 - 1)
+                        RCodeNew = Mid(RCodeStr, 1, FirstDigit - 1)
 
                         ' Padding keeps every pigeon line fixed-width: two-character FormatACode,
                         ' five-character RCodeNew, five-character ACodeNew, one year digit, date,
@@ -444,10 +443,8 @@ Partial Public Class RaceEvaluation
                     ' does not merge into the first.
                     UnikonDS.Reset()
                     ComboBox1.Items.Clear()
-                    Dim BeforePath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                     OpenFileDialog1.FileName = ""
-                    Dim CurrentYear = Now.Year.ToString
-                    OpenFileDialog1.InitialDirectory = BeforePath
+                    OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
                     LiveData = ""
                     Dim UnikonPath As String = ""
                     Dim readxmlUnikon As System.Xml.XmlReader = Nothing
@@ -465,13 +462,13 @@ Partial Public Class RaceEvaluation
                     ComboBox1.Visible = True
 
                     ' The distinct first-column values of the file's second table fill ComboBox1.
-                    Dim aa = From row In UnikonDS.Tables(1) Select row
-                    Dim bb As DataRow
+                    Dim ClockingRows = From row In UnikonDS.Tables(1) Select row
+                    Dim ClockingRow As DataRow
                     ComboBox1.Items.Clear()
-                    For Each bb In aa
-                        If ComboBox1.Items.Contains(bb(0)) Then
+                    For Each ClockingRow In ClockingRows
+                        If ComboBox1.Items.Contains(ClockingRow(0)) Then
                         Else
-                            ComboBox1.Items.Add(bb(0))
+                            ComboBox1.Items.Add(ClockingRow(0))
                         End If
                     Next
 
@@ -505,7 +502,7 @@ Partial Public Class RaceEvaluation
             End If
 
             If InputModeComboBox.Text = "Tauris Clock" Then
-                Dim TestFile As String = Nothing
+                Dim ClockFile As String = Nothing
                 ' The (x86) folder exists only on 64-bit Windows. Exactly one of the two branches
                 ' runs.
                 If My.Computer.FileSystem.DirectoryExists("c:\Program Files (x86)") Then
@@ -518,12 +515,12 @@ Partial Public Class RaceEvaluation
                         Exit Sub
                     End If
                     For Each ss2 In System.IO.Directory.GetFiles("c:\Program Files (x86)\TauRIS Club\race\", "*.d0*")
-                        TestFile = ss2
+                        ClockFile = ss2
                     Next
 
                     ' File.Exists returns False for Nothing, so a folder without a .d0 file ends
                     ' here with the download prompt.
-                    If System.IO.File.Exists(TestFile) = False Then
+                    If System.IO.File.Exists(ClockFile) = False Then
 
                         VariationTextBox.Focus()
                         MemberNoTextBox.Focus()
@@ -533,9 +530,9 @@ Partial Public Class RaceEvaluation
                     End If
                     ' The clock file is deleted after reading, so the next Enter does not load the
                     ' same download again.
-                    LiveData = My.Computer.FileSystem.ReadAllText(TestFile)
-                    If System.IO.File.Exists(TestFile) Then
-                        System.IO.File.Delete(TestFile)
+                    LiveData = My.Computer.FileSystem.ReadAllText(ClockFile)
+                    If System.IO.File.Exists(ClockFile) Then
+                        System.IO.File.Delete(ClockFile)
                     End If
                     Dim Tauris As BenzingLiveData
                     Tauris = New BenzingLiveData
@@ -551,9 +548,9 @@ Partial Public Class RaceEvaluation
                         Exit Sub
                     End If
                     For Each ss3 In System.IO.Directory.GetFiles("c:\Program Files\TauRIS Club\race\", "*.d0*")
-                        TestFile = ss3
+                        ClockFile = ss3
                     Next
-                    If System.IO.File.Exists(TestFile) = False Then
+                    If System.IO.File.Exists(ClockFile) = False Then
 
                         VariationTextBox.Focus()
                         MemberNoTextBox.Focus()
@@ -561,9 +558,9 @@ Partial Public Class RaceEvaluation
                         Exit Sub
 
                     End If
-                    LiveData = My.Computer.FileSystem.ReadAllText(TestFile)
-                    If System.IO.File.Exists(TestFile) Then
-                        System.IO.File.Delete(TestFile)
+                    LiveData = My.Computer.FileSystem.ReadAllText(ClockFile)
+                    If System.IO.File.Exists(ClockFile) Then
+                        System.IO.File.Delete(ClockFile)
                     End If
                     Dim Tauris As BenzingLiveData
                     Tauris = New BenzingLiveData
@@ -576,20 +573,20 @@ Partial Public Class RaceEvaluation
                 ' LocalApplicationData\VirtualStore is where Windows file virtualization redirects
                 ' writes that a program without elevation makes under Program Files, so the Tauris
                 ' download is looked for there.
-                Dim myDocs As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
-                Dim TestFile As String = Nothing
+                Dim LocalAppData As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+                Dim ClockFile As String = Nothing
                 If My.Computer.FileSystem.DirectoryExists("c:\Program Files (x86)") Then
-                    Dim dir2 = My.Computer.FileSystem.GetFiles(myDocs & "\VirtualStore\Program Files (x86)\TauRIS Club\race\")
+                    Dim dir2 = My.Computer.FileSystem.GetFiles(LocalAppData & "\VirtualStore\Program Files (x86)\TauRIS Club\race\")
 
                     If dir2.Count > 1 Then
                         MsgBox("More than 1 File in the Tauris Race Folder !")
                         Exit Sub
                     End If
-                    For Each ss2 In System.IO.Directory.GetFiles(myDocs & "\VirtualStore\Program Files (x86)\TauRIS Club\race\", "*.d0*")
-                        TestFile = ss2
+                    For Each ss2 In System.IO.Directory.GetFiles(LocalAppData & "\VirtualStore\Program Files (x86)\TauRIS Club\race\", "*.d0*")
+                        ClockFile = ss2
                     Next
 
-                    If System.IO.File.Exists(TestFile) = False Then
+                    If System.IO.File.Exists(ClockFile) = False Then
 
                         VariationTextBox.Focus()
                         MemberNoTextBox.Focus()
@@ -597,9 +594,9 @@ Partial Public Class RaceEvaluation
                         Exit Sub
 
                     End If
-                    LiveData = My.Computer.FileSystem.ReadAllText(TestFile)
-                    If System.IO.File.Exists(TestFile) Then
-                        System.IO.File.Delete(TestFile)
+                    LiveData = My.Computer.FileSystem.ReadAllText(ClockFile)
+                    If System.IO.File.Exists(ClockFile) Then
+                        System.IO.File.Delete(ClockFile)
                     End If
                     Dim Tauris As BenzingLiveData
                     Tauris = New BenzingLiveData
@@ -608,16 +605,16 @@ Partial Public Class RaceEvaluation
                 End If
                 If My.Computer.FileSystem.DirectoryExists("c:\Program Files (x86)") = False Then
 
-                    Dim dir3 = My.Computer.FileSystem.GetFiles(myDocs & "\VirtualStore\Program Files\TauRIS Club\race\")
+                    Dim dir3 = My.Computer.FileSystem.GetFiles(LocalAppData & "\VirtualStore\Program Files\TauRIS Club\race\")
 
                     If dir3.Count > 1 Then
                         MsgBox("More than 1 File in the Tauris Race Folder !")
                         Exit Sub
                     End If
-                    For Each ss3 In System.IO.Directory.GetFiles(myDocs & "\VirtualStore\Program Files\TauRIS Club\race\", "*.d0*")
-                        TestFile = ss3
+                    For Each ss3 In System.IO.Directory.GetFiles(LocalAppData & "\VirtualStore\Program Files\TauRIS Club\race\", "*.d0*")
+                        ClockFile = ss3
                     Next
-                    If System.IO.File.Exists(TestFile) = False Then
+                    If System.IO.File.Exists(ClockFile) = False Then
 
                         VariationTextBox.Focus()
                         MemberNoTextBox.Focus()
@@ -625,9 +622,9 @@ Partial Public Class RaceEvaluation
                         Exit Sub
 
                     End If
-                    LiveData = My.Computer.FileSystem.ReadAllText(TestFile)
-                    If System.IO.File.Exists(TestFile) Then
-                        System.IO.File.Delete(TestFile)
+                    LiveData = My.Computer.FileSystem.ReadAllText(ClockFile)
+                    If System.IO.File.Exists(ClockFile) Then
+                        System.IO.File.Delete(ClockFile)
                     End If
                     Dim Tauris As BenzingLiveData
                     Tauris = New BenzingLiveData

@@ -40,10 +40,10 @@ Partial Public Class RaceEvaluation
         Day1CloseTime = varConDate
         Day2OpenTime = varStartCon
         Day2DarkHours = varSession
-        Dim varDate11 As String = GetSunSet(varDate2)
-        Dim varDate22 As String = GetSunRise(varDate3)
-        Dim varTime11 As String = DateValue(varDate2) & " " & TimeValue(varDate11)
-        Dim varTime22 As String = DateValue(varDate3) & " " & TimeValue(varDate22)
+        Dim varSunset2 As String = GetSunSet(varDate2)
+        Dim varSunrise2 As String = GetSunRise(varDate3)
+        Dim varTime11 As String = DateValue(varDate2) & " " & TimeValue(varSunset2)
+        Dim varTime22 As String = DateValue(varDate3) & " " & TimeValue(varSunrise2)
 
         varConDate2 = DateAdd("n", MinutesAfterSunset, varTime11)
         varStartCon2 = DateAdd("n", -MinutesBeforeSunrise, varTime22)
@@ -159,7 +159,6 @@ Partial Public Class RaceEvaluation
         Dim reader As StreamReader
         Dim dateTo As Date
         Dim dateFrom As Date
-        Dim file As New List(Of String)()
 
         ' Text is converted to Date with the current culture. The window runs from one day before
         ' ring-in to one day after ring-out.
@@ -170,16 +169,16 @@ Partial Public Class RaceEvaluation
 
         dateTo = fRaceEvaluation.RingOutDtTextBox.Text
         dateTo = DateAdd(DateInterval.Day, 1, dateTo)
-        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
+        Dim EndDateTo As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
 
         ' Credentials always come from member number 1. First has no fallback, so that row must
         ' exist.
         Dim queryResult = fRaceEvaluation.DataSet1.Members.Where(Function(x) x.MemberNo = 1)
-        Dim BenzingLiveUleUserTokenCollection = (From item In queryResult Select item.BenzingLivePW, item.BenzingLiveUserName)
+        Dim BenzingLiveCredentials = (From item In queryResult Select item.BenzingLivePW, item.BenzingLiveUserName)
 
         ' The user name is checked before the token. Either empty value hides the wait panel and
         ' stops without a request.
-        If BenzingLiveUleUserTokenCollection.First.BenzingLiveUserName = "" Then
+        If BenzingLiveCredentials.First.BenzingLiveUserName = "" Then
             PleaseWaitPanel.Visible = False
             MsgBox("Benzing Live UserId not set !")
             VariationTextBox.Focus()
@@ -187,7 +186,7 @@ Partial Public Class RaceEvaluation
             Exit Sub
         End If
 
-        If BenzingLiveUleUserTokenCollection.First.BenzingLivePW = "" Then
+        If BenzingLiveCredentials.First.BenzingLivePW = "" Then
             PleaseWaitPanel.Visible = False
             MsgBox("Benzing Live User Token not set !")
             VariationTextBox.Focus()
@@ -195,20 +194,18 @@ Partial Public Class RaceEvaluation
             Exit Sub
         End If
 
-        Dim tok As String = BenzingLiveUleUserTokenCollection.First.BenzingLivePW
-        Dim BenzingLivecode As String = BenzingLiveUleUserTokenCollection.First.BenzingLiveUserName
+        Dim tok As String = BenzingLiveCredentials.First.BenzingLivePW
+        Dim BenzingLivecode As String = BenzingLiveCredentials.First.BenzingLiveUserName
         Try
 
-            request = DirectCast(HttpWebRequest.Create(Settings1.Default.BenzingLiveAddress & "?api_key=YOUR_API_KEY&token=" & tok & "&format=winspeed" & "&date_from=" & StartDateFrom & "&date_to=" & EndDateFrom & "&loft_id=" & BenzingLivecode & "&country=za"), HttpWebRequest)
+            request = DirectCast(HttpWebRequest.Create(Settings1.Default.BenzingLiveAddress & "?api_key=YOUR_API_KEY&token=" & tok & "&format=winspeed" & "&date_from=" & StartDateFrom & "&date_to=" & EndDateTo & "&loft_id=" & BenzingLivecode & "&country=za"), HttpWebRequest)
             response = DirectCast(request.GetResponse(), HttpWebResponse)
             reader = New StreamReader(response.GetResponseStream)
 
             Dim s As String = reader.ReadToEnd
 
-            Dim fileStringVar As String = s
-
             Dim jss As New System.Web.Script.Serialization.JavaScriptSerializer()
-            Dim files As jsonImageArray = jss.Deserialize(Of jsonImageArray)(fileStringVar)
+            Dim files As jsonImageArray = jss.Deserialize(Of jsonImageArray)(s)
             ' A reply without a file list makes the loop throw. The raw reply text then decides
             ' which message is shown, the reply itself when it is neither known case.
             Try
@@ -261,7 +258,6 @@ Partial Public Class RaceEvaluation
         Dim strPath As String
         Dim dateTo As Date
         Dim dateFrom As Date
-        Dim file As New List(Of String)()
 
         ' The request window runs from one day before the clock date to two days after it, in
         ' yyyy-MM-dd form.
@@ -271,14 +267,14 @@ Partial Public Class RaceEvaluation
 
         dateTo = fRaceEvaluation.ClocDateTextBox.Text
         dateTo = DateAdd(DateInterval.Day, 2, dateTo)
-        Dim EndDateFrom As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
+        Dim EndDateTo As String = Year(dateTo) & "-" & Format(Month(dateTo), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dateTo), "00")
 
         Dim queryResult = fRaceEvaluation.DataSet1.Members.Where(Function(x) x.MemberNo = 1)
-        Dim BenzingLiveUleUserTokenCollection = (From item In queryResult Select item.BenzingLivePW, item.BenzingLiveUserName)
+        Dim BenzingLiveCredentials = (From item In queryResult Select item.BenzingLivePW, item.BenzingLiveUserName)
 
         ' The token is read from the same BenzingLivePW column used by the web request, and no
         ' user name is needed here.
-        If BenzingLiveUleUserTokenCollection.First.BenzingLivePW = "" Then
+        If BenzingLiveCredentials.First.BenzingLivePW = "" Then
             PleaseWaitPanel.Visible = False
             MsgBox("Topigeon User Token not set !")
             VariationTextBox.Focus()
@@ -286,13 +282,13 @@ Partial Public Class RaceEvaluation
             Exit Sub
         End If
 
-        Dim tok As String = BenzingLiveUleUserTokenCollection.First.BenzingLivePW
+        Dim tok As String = BenzingLiveCredentials.First.BenzingLivePW
         ' The table is cleared so the XML handed to the downloader holds exactly one request row.
         DataSet1.TopigeonClock.Clear()
         Dim NewTopigeonClock As VelriRel.DataSet1.TopigeonClockRow = DataSet1.TopigeonClock.NewTopigeonClockRow()
         NewTopigeonClock.FancierToken = tok
         NewTopigeonClock.DateFrom = StartDateFrom
-        NewTopigeonClock.DateTo = EndDateFrom
+        NewTopigeonClock.DateTo = EndDateTo
         DataSet1.TopigeonClock.Rows.Add(NewTopigeonClock)
         Dim Topigeonfilespath As String = ""
         Topigeonfilespath = My.Computer.FileSystem.SpecialDirectories.MyDocuments
