@@ -72,7 +72,7 @@ Public Class ExportResults
                                                                          Select (union_iter)
         Dim commad As String
         Dim Quote As String
-        Quote = Chr(34)
+        Quote = ControlChars.Quote
 
         Dim results_list As New List(Of String)
 
@@ -244,7 +244,7 @@ Public Class ExportResults
 
         Dim commad As String
         Dim Quote As String
-        Quote = Chr(34)
+        Quote = ControlChars.Quote
 
         Dim results_list As New List(Of String)
 

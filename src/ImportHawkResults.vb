@@ -212,9 +212,9 @@ Public Class ImportHawkResults
 
     Private Sub LibHoursTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LibHoursTxt.KeyPress
 
-        ' Backspace (8) is let through, and every other non-digit key is discarded.
-        If Asc(e.KeyChar) = 8 Then Exit Sub
-        If Not IsNumeric(e.KeyChar) Then e.KeyChar = Chr(0) : e.Handled = True
+        ' Backspace is let through, and every other non-digit key is discarded.
+        If e.KeyChar = ControlChars.Back Then Exit Sub
+        If Not IsNumeric(e.KeyChar) Then e.KeyChar = ControlChars.NullChar : e.Handled = True
     End Sub
 
     Private Sub LibHoursTxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LibHoursTxt.KeyUp
@@ -232,8 +232,8 @@ Public Class ImportHawkResults
 
     Private Sub LibMinutesTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LibMinutesTxt.KeyPress
 
-        If Asc(e.KeyChar) = 8 Then Exit Sub
-        If Not IsNumeric(e.KeyChar) Then e.KeyChar = Chr(0) : e.Handled = True
+        If e.KeyChar = ControlChars.Back Then Exit Sub
+        If Not IsNumeric(e.KeyChar) Then e.KeyChar = ControlChars.NullChar : e.Handled = True
     End Sub
 
     Private Sub LibMinutesTxt_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LibMinutesTxt.KeyUp
@@ -249,8 +249,8 @@ Public Class ImportHawkResults
 
     Private Sub LibSecondsTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LibSecondsTxt.KeyPress
 
-        If Asc(e.KeyChar) = 8 Then Exit Sub
-        If Not IsNumeric(e.KeyChar) Then e.KeyChar = Chr(0) : e.Handled = True
+        If e.KeyChar = ControlChars.Back Then Exit Sub
+        If Not IsNumeric(e.KeyChar) Then e.KeyChar = ControlChars.NullChar : e.Handled = True
     End Sub
 
     Private Sub LibSecondsTxt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LibSecondsTxt.Leave

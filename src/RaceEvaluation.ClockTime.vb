@@ -76,13 +76,12 @@ Partial Public Class RaceEvaluation
     End Sub
 
     Private Sub ClockHoursTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockHoursTxt.KeyPress
-        ' Code 8 is Backspace, which passes before the digit test so the user can still delete
-        ' characters.
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        ' Backspace passes before the digit test so the user can still delete characters.
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         ' Any other non-digit key is swallowed: the character is blanked and the event is marked
         ' handled, so nothing reaches the box.
         If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub
@@ -118,9 +117,9 @@ Partial Public Class RaceEvaluation
 
     Private Sub ClockMinutesTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockMinutesTxt.KeyPress
         ' Backspace is let through before the digit test, as in the hours box.
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub
@@ -151,9 +150,9 @@ Partial Public Class RaceEvaluation
     End Sub
     Private Sub ClockSecondsTxt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClockSecondsTxt.KeyPress
         ' Seconds use the same key filter: digits and Backspace only.
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         If IsNumeric(e.KeyChar) = False Then ' chaqrachteriaci aris tu ara
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub
@@ -210,9 +209,9 @@ Partial Public Class RaceEvaluation
 
     Private Sub MemberNoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MemberNoTextBox.KeyPress
         ' Digits, Backspace, and the "s" that opens the member search.
-        If Asc(e.KeyChar) = 8 Or LCase(e.KeyChar) = "s" Then Exit Sub
+        If e.KeyChar = ControlChars.Back Or LCase(e.KeyChar) = "s" Then Exit Sub
         If IsNumeric(e.KeyChar) = False Then
-            e.KeyChar = Chr(0)
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub

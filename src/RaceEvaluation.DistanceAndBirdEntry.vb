@@ -176,9 +176,9 @@ Partial Public Class RaceEvaluation
     Private Sub VariationTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles VariationTextBox.KeyPress
         ' Backspace and '-' pass, so a negative variation can be typed. Every other non-digit is
         ' dropped.
-        If Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 45 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Or Asc(e.KeyChar) = 45 Then Exit Sub
         If IsNumeric(e.KeyChar) = False Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
             e.Handled = True
         End If
     End Sub
@@ -222,14 +222,14 @@ Partial Public Class RaceEvaluation
     Private Sub RingNoTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RingNoTextBox.KeyPress
         ' Enter is consumed here so the box does not act on it. The KeyUp handler uses it to move
         ' on.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then Exit Sub
-        ' Setting KeyChar to ChrW(0) is what drops the key. It also blanks Enter, which is already
+        If e.KeyChar = ControlChars.Back Then Exit Sub
+        ' Setting KeyChar to NullChar is what drops the key. It also blanks Enter, which is already
         ' marked handled.
         If IsNumeric(e.KeyChar) = False Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub 'RingNoTextBox_KeyPress
 
@@ -267,18 +267,18 @@ Partial Public Class RaceEvaluation
     End Sub 'RingNoTextBox_KeyUp
 
     Private Sub LettersTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LettersTextBox.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         ' Drops printable ASCII outside A-Z and a-z, such as space, digits and punctuation.
         ' Control keys and characters above 126 still pass.
         If Asc(e.KeyChar) > 31 And Asc(e.KeyChar) < 65 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         ElseIf Asc(e.KeyChar) > 90 And Asc(e.KeyChar) < 97 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         ElseIf Asc(e.KeyChar) > 122 And Asc(e.KeyChar) < 127 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
@@ -291,12 +291,12 @@ Partial Public Class RaceEvaluation
     End Sub
 
     Private Sub YearTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles YearTextBox.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         If Not IsNumeric(e.KeyChar) Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
@@ -309,16 +309,16 @@ Partial Public Class RaceEvaluation
     End Sub
 
     Private Sub ColourTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColourTextBox.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         If Asc(e.KeyChar) > 31 And Asc(e.KeyChar) < 65 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         ElseIf Asc(e.KeyChar) > 90 And Asc(e.KeyChar) < 97 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         ElseIf Asc(e.KeyChar) > 122 And Asc(e.KeyChar) < 127 Then
-            e.KeyChar = ChrW(0)
+            e.KeyChar = ControlChars.NullChar
         End If
     End Sub
 
@@ -331,15 +331,15 @@ Partial Public Class RaceEvaluation
     End Sub
 
     Private Sub SexTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SexTextBox.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
         End If
-        If Asc(e.KeyChar) = 8 Then Exit Sub
+        If e.KeyChar = ControlChars.Back Then Exit Sub
         ' Only C, c, H or h are accepted. Every other key, Enter included, is blanked.
         If Asc(e.KeyChar) = 67 Or Asc(e.KeyChar) = 99 Or Asc(e.KeyChar) = 72 Or Asc(e.KeyChar) = 104 Then
             Exit Sub
         End If
-        e.KeyChar = ChrW(0)
+        e.KeyChar = ControlChars.NullChar
     End Sub
 
     Private Sub SexTextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SexTextBox.KeyUp
