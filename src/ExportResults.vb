@@ -51,10 +51,10 @@ Public Class ExportResults
         End If
         ' This query is deferred. Count runs it once and the For Each runs it again over the rows
         ' loaded at form load.
-        Dim results As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From results08 In Me.DataSet1.RaceResults _
-                                     Where (results08.RaceName = Me.RaceNameComboBox.Text) _
-                                           And (results08.Club = Me.ClubNameComboBox.Text) _
-                                    Select results08
+        Dim results As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From result In Me.DataSet1.RaceResults _
+                                     Where (result.RaceName = Me.RaceNameComboBox.Text) _
+                                           And (result.Club = Me.ClubNameComboBox.Text) _
+                                    Select result
 
         ' This returns before the wait cursor is set, so there is no cursor to restore.
         If results.Count = 0 Then
@@ -70,7 +70,7 @@ Public Class ExportResults
 
         Dim union As EnumerableRowCollection(Of DataSet1.UnionInfoRow) = From union_iter In Me.DataSet1.UnionInfo _
                                                                          Select (union_iter)
-        Dim commad As String
+        Dim QuotedRace As String
         Dim Quote As String
         Quote = ControlChars.Quote
 
@@ -78,8 +78,8 @@ Public Class ExportResults
 
         ' At least one Participants row must match the race and club, or First throws. That
         ' happens outside the Try, while the wait cursor is already showing.
-        commad = Quote & participants.First.RaceName & Quote
-        Dim ClubRace As String = Quote & participants.First.Club & Quote
+        QuotedRace = Quote & participants.First.RaceName & Quote
+        Dim QuotedClub As String = Quote & participants.First.Club & Quote
         Dim Members As Integer = participants.First.Members
         Dim Birds As Integer = participants.First.Birds
 
@@ -88,7 +88,7 @@ Public Class ExportResults
 
         ' The header has five fields, e.g. Union,"Ashford","North",12,340. The union name is
         ' unquoted, and members and birds are written as plain numbers.
-        results_list.Add(Union_Name & "," & commad & "," & ClubRace & "," & Members & "," & Birds)
+        results_list.Add(Union_Name & "," & QuotedRace & "," & QuotedClub & "," & Members & "," & Birds)
 
         For Each ExportData In results
 
@@ -224,10 +224,10 @@ Public Class ExportResults
 
         ' There is no drive check on this path. The dialog supplies the full file path.
         Dim FName As String = Me.SaveFileDialog1.FileName
-        Dim results As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From results08 In Me.DataSet1.RaceResults _
-                             Where (results08.RaceName = Me.RaceNameComboBox.Text) _
-                                   And (results08.Club = Me.ClubNameComboBox.Text) _
-                            Select results08
+        Dim results As EnumerableRowCollection(Of DataSet1.RaceResultsRow) = From result In Me.DataSet1.RaceResults _
+                             Where (result.RaceName = Me.RaceNameComboBox.Text) _
+                                   And (result.Club = Me.ClubNameComboBox.Text) _
+                            Select result
         If results.Count = 0 Then
             MsgBox("No results for Selected Race", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -242,7 +242,7 @@ Public Class ExportResults
         Dim union As EnumerableRowCollection(Of DataSet1.UnionInfoRow) = From union_iter In Me.DataSet1.UnionInfo _
                                                                          Select (union_iter)
 
-        Dim commad As String
+        Dim QuotedRace As String
         Dim Quote As String
         Quote = ControlChars.Quote
 
@@ -250,14 +250,14 @@ Public Class ExportResults
 
         ' The same precondition applies: a matching Participants row and a UnionInfo row must
         ' exist.
-        commad = Quote & participants.First.RaceName & Quote
-        Dim ClubRace As String = Quote & participants.First.Club & Quote
+        QuotedRace = Quote & participants.First.RaceName & Quote
+        Dim QuotedClub As String = Quote & participants.First.Club & Quote
         Dim Members As Integer = participants.First.Members
         Dim Birds As Integer = participants.First.Birds
 
         Dim Union_Name As String = union.First.UnionName
 
-        results_list.Add(Union_Name & "," & commad & "," & ClubRace & "," & Members & "," & Birds)
+        results_list.Add(Union_Name & "," & QuotedRace & "," & QuotedClub & "," & Members & "," & Birds)
 
         ' Same column order as the drive export above.
         For Each ExportData In results

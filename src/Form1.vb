@@ -61,10 +61,10 @@ Public Class Form1
         Try
             'Refresh report source to stop flickering(bug in crystal reports) of the report button if it contains save data
             'as the data stays in the ChecklistRpt for a minute.
-            CType(ChecklistRprt, CrystalDecisions.CrystalReports.Engine.ReportDocument).SetDataSource("")
+            ChecklistRprt.SetDataSource("")
             Reports.Refresh()
             ChecklistRprt.Dispose()
-            CType(ChecklistRprt, CrystalDecisions.CrystalReports.Engine.ReportDocument).Close()
+            ChecklistRprt.Close()
         Catch ex As Exception
 
         End Try

@@ -102,9 +102,7 @@ Public Class ImportHawkResults
             MsgBox("You must select the Race and club !")
             Exit Sub
         End If
-        Dim F1 As String
-        F1 = OpenFileDialog1.FileName
-        If My.Computer.FileSystem.FileExists(F1) = False Then
+        If My.Computer.FileSystem.FileExists(OpenFileDialog1.FileName) = False Then
             MsgBox("No File Found", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -200,7 +198,7 @@ Public Class ImportHawkResults
         Me.RaceResultsTableAdapter.Fill(Me.DataSet1.RaceResults)
 
 
-        'formty position
+        'form position
         Me.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.Location = New Point(0, 0)
 

@@ -27,11 +27,11 @@ Public Class RaceAdmin
 
         ' The list is rebuilt on every drop-down from the loaded rows, with Distinct so each race
         ' name appears once.
-        Dim classifications = From rr In DataSet1.RaceResults
+        Dim raceNames = From rr In DataSet1.RaceResults
                          Select rr.RaceName Distinct
         ComboBox1.Items.Clear()
-        For Each c In classifications
-            ComboBox1.Items.Add(c)
+        For Each raceName In raceNames
+            ComboBox1.Items.Add(raceName)
         Next
 
     End Sub
@@ -40,12 +40,12 @@ Public Class RaceAdmin
 
         ' Clubs are limited to those with results in the race currently shown in ComboBox1, each
         ' listed once.
-        Dim types = From rr In DataSet1.RaceResults
+        Dim clubs = From rr In DataSet1.RaceResults
                     Where rr.RaceName = ComboBox1.Text
                     Select rr.Club Distinct
         ComboBox2.Items.Clear()
-        For Each t In types
-            ComboBox2.Items.Add(t)
+        For Each club In clubs
+            ComboBox2.Items.Add(club)
         Next
 
         ' The delete options stay hidden (see Load) until a race has been chosen.
