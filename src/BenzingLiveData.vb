@@ -83,7 +83,7 @@ Public Class BenzingLiveData
         Dim Raceno As Integer
         Dim ClockingDate As Date
         Dim Year As Integer
-        Dim Vandaag As String
+        Dim ClockStartDay As String
         ' Splitting on vbNewLine needs CR+LF line ends. A file with bare LF ends arrives as one
         ' line.
         Lines = Split(LiveData, vbNewLine)
@@ -93,7 +93,7 @@ Public Class BenzingLiveData
         Year = Microsoft.VisualBasic.DateAndTime.Year(ClocDate)
         ' This builds yyMMdd from the clock start date: the last two year digits, then two-digit
         ' month and day. For example, month 4 and day 9 become "0409" after the year digits.
-        Vandaag = Mid(Year.ToString, 3, 2) & Format(Month(ClocDate), "00") & Format(Microsoft.VisualBasic.DateAndTime.Day(ClocDate), "00")
+        ClockStartDay = Mid(Year.ToString, 3, 2) & Format(Month(ClocDate), "00") & Format(Microsoft.VisualBasic.DateAndTime.Day(ClocDate), "00")
         Raceno = Val(fRaceEvaluation.RaceNoComboBox.Text)
         RingNo = ""
         PigeonClockTime = Nothing
@@ -112,7 +112,7 @@ Public Class BenzingLiveData
                 ' A header block matches when columns 43-48 hold the yyMMdd of the clock start
                 ' day. The race number in columns 15-16 two lines further down must also equal
                 ' Raceno.
-                If Mid(Lines.ElementAt(LineNo), 43, 6) = Vandaag And Val(Mid(Lines.ElementAt(LineNo + 2), 15, 2)) = Raceno Then
+                If Mid(Lines.ElementAt(LineNo), 43, 6) = ClockStartDay And Val(Mid(Lines.ElementAt(LineNo + 2), 15, 2)) = Raceno Then
                     FanciersName = Trim(Mid(Lines.ElementAt(LineNo), 7, 25))
                     ' The yyMMdd and HHmmss fields are rebuilt as "dd/MM/yy HH:mm:ss". The
                     ' assignment to Date parses with the current culture, so this expects
@@ -185,7 +185,7 @@ Public Class BenzingLiveData
                 ' Benzing Live differs from Benzing Clock in two ways. The race number is three
                 ' characters wide, and the master time comes before the pigeon time in the header
                 ' line. The race number box was already filled in Load for this mode.
-                If Mid(Lines.ElementAt(LineNo), 43, 6) = Vandaag And Val(Mid(Lines.ElementAt(LineNo + 2), 15, 3)) = Raceno Then
+                If Mid(Lines.ElementAt(LineNo), 43, 6) = ClockStartDay And Val(Mid(Lines.ElementAt(LineNo + 2), 15, 3)) = Raceno Then
                     FanciersName = Trim(Mid(Lines.ElementAt(LineNo), 7, 25))
                     MasterClockTime = Mid(Lines.ElementAt(LineNo), 59, 2) & "/" & Mid(Lines.ElementAt(LineNo), 57, 2) & "/" & Mid(Lines.ElementAt(LineNo), 55, 2) & " " & Mid(Lines.ElementAt(LineNo), 61, 2) & ":" & Mid(Lines.ElementAt(LineNo), 63, 2) & ":" & Mid(Lines.ElementAt(LineNo), 65, 2)
                     PigeonClockTime = Mid(Lines.ElementAt(LineNo), 71, 2) & "/" & Mid(Lines.ElementAt(LineNo), 69, 2) & "/" & Mid(Lines.ElementAt(LineNo), 67, 2) & " " & Mid(Lines.ElementAt(LineNo), 73, 2) & ":" & Mid(Lines.ElementAt(LineNo), 75, 2) & ":" & Mid(Lines.ElementAt(LineNo), 77, 2)
@@ -669,17 +669,12 @@ Public Class BenzingLiveData
             Dim SecPerHour As Integer = Tijdperuur.First.SecPerHour
             For Each ringelock In ringclock
 
-                Dim ringvandeelektroniese, Alfavandieelektroniese, jaarvandieelektroniese As String
-                Dim ringvandieduif, alfavandieduif, jaarvandieduif As String
-                ringvandeelektroniese = ringelock.RingNo
-                Alfavandieelektroniese = ringelock.Letters
-                jaarvandieelektroniese = ringelock.Year
-                Dim huidige_raceringe = From n In DataSet1.RaceResults Where n.RingNo = ringvandeelektroniese AndAlso n.Letters = Alfavandieelektroniese AndAlso n.Year = jaarvandieelektroniese _
+                Dim huidige_raceringe = From n In DataSet1.RaceResults Where n.RingNo = ringelock.RingNo AndAlso n.Letters = ringelock.Letters AndAlso n.Year = ringelock.Year _
                                     AndAlso n.RaceName = fRaceEvaluation.RaceNameComboBox.Text Select n
                 ' The query does not filter on member, so a ring already in RaceResults for this
                 ' race under any member is skipped with a message.
                 If huidige_raceringe.Count >= 1 Then
-                    MsgBox(ringvandeelektroniese & " " & Alfavandieelektroniese & " " & jaarvandieelektroniese & "Has already been entered in this Race and cannot be entered again !")
+                    MsgBox(ringelock.RingNo & " " & ringelock.Letters & " " & ringelock.Year & "Has already been entered in this Race and cannot be entered again !")
                     Continue For
                 End If
                 Dim PigeonClockTime, newclockDateTime As Date
@@ -751,9 +746,6 @@ Public Class BenzingLiveData
                 ' Distance times 60 over seconds gives distance units per minute. For example, 720
                 ' over 3600 s gives 12.
                 snelheid = Math.Round(Val(HiddenDistanceTextBox.Text) * 60 / FlightSeconds, 5)
-                ringvandieduif = ringelock.RingNo
-                alfavandieduif = ringelock.Letters
-                jaarvandieduif = ringelock.Year
                 Dim ClubPools As String = ""
 
                 ' Each ticked pool adds its header name and a space; Pools5 adds no space. The
@@ -778,8 +770,8 @@ Public Class BenzingLiveData
                 FedPools = RTrim(FedPools)
                 ' A match here updates the existing result row in place instead of adding a second
                 ' one.
-                Dim CheckForDoubleLift = From n In DataSet1.RaceResults Where n.RaceName = Label14.Text AndAlso n.MemberNo = MemberNoTextBox.Text AndAlso n.RingNo = ringvandieduif _
-                                         AndAlso n.Letters = alfavandieduif AndAlso n.Year = jaarvandieduif Select n
+                Dim CheckForDoubleLift = From n In DataSet1.RaceResults Where n.RaceName = Label14.Text AndAlso n.MemberNo = MemberNoTextBox.Text AndAlso n.RingNo = ringelock.RingNo _
+                                         AndAlso n.Letters = ringelock.Letters AndAlso n.Year = ringelock.Year Select n
 
                 If CheckForDoubleLift.Count = 1 Then
 
@@ -823,7 +815,7 @@ Public Class BenzingLiveData
                     DataSetRow.MemberNo = MemberNoTextBox.Text
                     DataSetRow.LoftName = LoftNameTextBox.Text
                     DataSetRow.RingNo = ringelock.RingNo
-                    DataSetRow.Letters = alfavandieduif
+                    DataSetRow.Letters = ringelock.Letters
 
                     DataSetRow.Year = ringelock.Year
 
